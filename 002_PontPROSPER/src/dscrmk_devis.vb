@@ -1,0 +1,2 @@
+Partial Class dscrmk_devis
+End Class
