@@ -6,7 +6,6 @@ Partial Public Class Reflex_Client
     ''' This is the longest product code sent, and longer codes are cut to this length in
     ''' MAJ_Produits.
     ''' </summary>
-    Public Const M_MAX_CODE As Integer = 10
 #Region "Transferts Prosper-Reflex"
 
     ''' <summary>

@@ -6,7 +6,6 @@ Imports System.Data.OleDb
 
 Partial Public Class Reflex_Client
 
-    Public Const M_MAX_CODE As Integer = 10
 
     ''' <summary>
     ''' Copies REPRES from the business database into crmk_commercial, with one row per

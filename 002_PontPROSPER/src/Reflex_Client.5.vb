@@ -8,7 +8,6 @@ Partial Public Class Reflex_Client
     ''' Longest manufacturer code kept. Longer staff codes are cut to this length in MAJ_Fabricant
     ''' only.
     ''' </summary>
-    Public Const M_MAX_CODE As Integer = 10
 
 #End Region
 

@@ -9,7 +9,7 @@ Partial Public Class dsFacture
         Implements Global.System.Collections.IEnumerable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function AddDEVISOPTRow( _
+        Public Overloads Function AddDEVISOPTRow( _
                     ByVal ADRESSE_1 As String,  _
                     ByVal ADRESSE_2 As String,  _
                     ByVal CODE_CLIENT As String,  _
