@@ -579,6 +579,47 @@ Module Lecture_fichier_Opt
 
     End Sub
     ''' <summary>
+    ''' Lit la tête du devis F (le texte DETAIL_DU_DEVIS de DEVISOPT écrit dans un fichier, ou le
+    ''' fichier .OPT du devis) avec Memo_Devis_Detail, qui lit cette même disposition : nombre de
+    ''' composantes, version, devis à jour, nombres de lignes de coût et de synthèse. Si le devis est
+    ''' à jour (AJOUR = 1), le fichier 9 reste ouvert sur la première ligne de coût pour LireOpt2 : le
+    ''' fichier finit par CDEF coûts de 11 lignes, les lignes lues entre coûts et synthèses (2, ou 3
+    ''' à partir de la version 109) et SYNT synthèses de 19 lignes.
+    ''' </summary>
+    Sub LireOpt1(ByRef F As String)
+        Dim l_Detail As New Memo_Devis_Detail
+        Dim l_Lignes As New List(Of String)
+        Dim i As Integer
+
+        Try
+            FileOpen(9, F, OpenMode.Input)
+            Do While Not EOF(9)
+                l_Lignes.Add(LineInput(9))
+            Loop
+            FileClose(9)
+
+            l_Detail.Chaine = String.Join(vbCrLf, l_Lignes.ToArray())
+            If Not l_Detail.Lecture() Then Throw New Exception("Lecture du détail du devis impossible")
+            NBCOMP = l_Detail.Nombre_Composantes
+            Niveau_Version = Val(l_Detail.Num_Version)
+            AJOUR = l_Detail.Infos_Details.AJour
+            CDEF = l_Detail.Nombre_Couts_Detailles
+            SYNT = l_Detail.Nombre_Ligne_Synthese
+
+            If AJOUR = 1 Then
+                FileOpen(9, F, OpenMode.Input)
+                For i = 1 To l_Lignes.Count - 11 * CDEF - IIf(Niveau_Version >= 109, 3, 2) - 19 * SYNT
+                    LineInput(9)
+                Next
+            End If
+        Catch ex As Exception
+            ' Même reprise que LireOpt0 et LireOpt2 : AJOUR à 0, message, fichier fermé.
+            FileClose(9)
+            AJOUR = 0
+            MsgBox("Anomalie durant la lecture du devis n° " & NDEVIS & "." & vbCrLf & "Le fichier est peut-être endommagé." & vbCrLf & "Certaines données pourraient être incomplètes ou perdues.", MsgBoxStyle.Critical, "Chargement d'un devis")
+        End Try
+    End Sub
+    ''' <summary>
     ''' Reads the cost lines and cost summaries from file number 9, which must already be open and
     ''' positioned at the first cost line. COUTDEF_Renamed and SYNTHESE must be dimensioned to at
     ''' least CDEF and SYNT. File 9 is closed on exit, whether the read succeeded or not.
