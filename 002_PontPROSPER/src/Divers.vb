@@ -401,7 +401,7 @@ err_Format:
 			End If
 			' The name is the last 4 characters of Timer*100 plus Ext, or ".tmp". On a name clash
 			' it waits 0.3 s and retries, and gives up with "" after 9 tries.
-			g$ = Chemin & Right(Str(Timer * 100), 4) & IIf(Ext > "", Ext, ".tmp")
+			g$ = Chemin & Right(Str(DateAndTime.Timer * 100), 4) & IIf(Ext > "", Ext, ".tmp")
 			If Dir(g$) = "" Then
 				h = FreeFile()
 				FileOpen(h, g$, OpenMode.Output)
@@ -409,8 +409,8 @@ err_Format:
 				FichierTemporaire = g$
 				Exit Do
 			End If
-			ff = Timer + 0.3
-			Do Until Timer > ff
+			ff = DateAndTime.Timer + 0.3
+			Do Until DateAndTime.Timer > ff
 			Loop
 		Loop
 
