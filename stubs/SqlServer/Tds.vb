@@ -276,7 +276,7 @@ Public Class SessionTds
                 Dim v As Object
                 Try
                     v = rdr.GetValue(i)
-                Catch ex As FormatException
+                Catch ex As Exception When Not TypeOf ex Is IOException
                     v = DBNull.Value
                 End Try
                 EcrireValeur(cols(i), v)
@@ -289,7 +289,7 @@ Public Class SessionTds
 
     ''' <summary>Le type TDS d'une colonne, d'après son type déclaré, sinon d'après sa valeur.</summary>
     Private Function Decrire(ByVal nom As String, ByVal declaration As String, ByVal typeNet As Type) As Colonne
-        Dim c As New Colonne With {.Nom = nom, .Type = NVARCHAR, .Taille = &HFFFF}
+        Dim c As New Colonne With {.Nom = Left(nom, 128), .Type = NVARCHAR, .Taille = &HFFFF}
         Dim m As Match = Regex.Match(declaration.ToLowerInvariant, "^\s*([a-z ]*[a-z])\s*(?:\(\s*(-?\d+)\s*(?:,\s*(\d+))?)?")
         Dim base As String = m.Groups(1).Value
         If base = "" Then
