@@ -6,7 +6,7 @@ Imports System.Data.SqlClient
 ''' </summary>
 Public Class AdodbTests
 
-    <Fact(Skip:="awaits the SQL Server stand-in (issue 7), which .ci/run does not start yet")> _
+    <Fact()> _
     Public Sub Recordset_LitLesLignesDeParamDivers()
         Dim port As String = Environment.GetEnvironmentVariable("SQLSERVER_PORT")
         Dim source As String = System.Net.IPAddress.Loopback.ToString & "," & IIf(String.IsNullOrEmpty(port), "1433", port)
