@@ -123,7 +123,7 @@ Public Class CalrevoDataTests
         cnx.Rollback()
         Assert.False(cnx.TransactionStarted)
 
-        Dim lu As dscrmk_categorie = Lire(Connexion())
+        Dim lu As dscrmk_categorie = Lire(cnx)
         Assert.Equal(1, lu.crmk_categorie.Rows.Count)
         Assert.Equal("A", lu.crmk_categorie(0).cod_categorie)
     End Sub
