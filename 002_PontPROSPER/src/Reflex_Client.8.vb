@@ -3,7 +3,6 @@ Imports VSOleDb
 Imports System.Runtime.InteropServices
 Imports System.Data
 Imports System.Data.SqlClient
-Imports System.String
 Imports System.Math
 Imports System
 Imports Microsoft.SqlServer.Management.Smo
