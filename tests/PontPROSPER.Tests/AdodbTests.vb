@@ -2,14 +2,13 @@ Imports System.Data.SqlClient
 
 ''' <summary>
 ''' ADODB (stubs/) reading PARAMDIVERS the way Divers.GestionInterneEnEuros does, on the SQL Server
-''' stand-in at this machine's port SQLSERVER_PORT (1433 when unset), in a catalog of its own.
+''' stand-in (Banc.Serveur), in a catalog of its own.
 ''' </summary>
 Public Class AdodbTests
 
     <Fact()> _
     Public Sub Recordset_LitLesLignesDeParamDivers()
-        Dim port As String = Environment.GetEnvironmentVariable("SQLSERVER_PORT")
-        Dim source As String = System.Net.IPAddress.Loopback.ToString & "," & IIf(String.IsNullOrEmpty(port), "1433", port)
+        Dim source As String = Banc.Serveur()
         Dim base As String = "TestsAdodb" & Guid.NewGuid.ToString("N")
 
         Using cnx As New SqlConnection("Data Source=" & source & ";Initial Catalog=" & base & ";User ID=PROSPER;Password=x")

@@ -9,7 +9,7 @@ Public Class CalrevoDataTests
 
     Private Function Connexion() As claSQLConnection
         Dim cnx As New claSQLConnection
-        cnx.DataSourceName = "127.0.0.1"
+        cnx.DataSourceName = Banc.Serveur()
         cnx.DataBaseName = "CALREVO_TESTS"
         cnx.UserId = "tests"
         cnx.UserPassword = "tests"

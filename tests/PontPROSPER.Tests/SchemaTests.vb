@@ -12,7 +12,7 @@ Public Class SchemaTests
 
     Private Function Base(ByVal script As String) As claSQLConnection
         Dim cnx As New claSQLConnection
-        cnx.DataSourceName = "127.0.0.1"
+        cnx.DataSourceName = Banc.Serveur()
         cnx.DataBaseName = "SCHEMA_" & Guid.NewGuid.ToString("N")
         cnx.UserId = "tests"
         cnx.UserPassword = "tests"

@@ -7,7 +7,7 @@ Imports System.Data.SqlClient
 Public Class SqlServerTests
 
     Private Function Connexion() As SqlConnection
-        Dim cn As New SqlConnection("Data Source=127.0.0.1;Initial Catalog=TEST_" & Guid.NewGuid.ToString("N") & ";User ID=sa;Password=x")
+        Dim cn As New SqlConnection("Data Source=" & Banc.Serveur() & ";Initial Catalog=TEST_" & Guid.NewGuid.ToString("N") & ";User ID=sa;Password=x")
         cn.Open()
         Dim cmd As New SqlCommand("CREATE TABLE [dbo].[CLIENTS] ([Id] [int] IDENTITY(1,1) NOT NULL, [CODE] [nvarchar](10) NOT NULL, " & _
             "[SOLDE] [decimal](10, 2) NULL, [JOUR] [datetime] NULL, [ACTIF] [bit] NOT NULL CONSTRAINT [DF_ACTIF] DEFAULT ((1))) ON [PRIMARY]", cn)
