@@ -34,7 +34,7 @@ Namespace Reflex.Data
                 Using rdr As SqlDataReader = New SqlCommand(sql, cnx).ExecuteReader
                     Dim ligne As Boolean = rdr.Read
                     For i As Integer = 0 To rdr.FieldCount - 1
-                        m_Champs.Add(New Champ With {.Valeur = IIf(ligne, rdr(i), Nothing)})
+                        m_Champs.Add(New Champ With {.Valeur = If(ligne, rdr(i), Nothing)})
                     Next
                 End Using
             End Using
