@@ -16,6 +16,83 @@ Partial Class Frm_edtTransfert
     'Requise par le Concepteur Windows Form
     Private components As System.ComponentModel.IContainer
 
+    'REMARQUE : la procédure suivante est requise par le Concepteur Windows Form
+    'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
+    'Ne la modifiez pas à l'aide de l'éditeur de code.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.ongletprinc = New Reflex.Onglet
+        Me.TabPage1 = New System.Windows.Forms.TabPage
+        Me.Tableau2 = New Reflex.Tableau
+        Me.zdtpr_date_fin_up = New Reflex.ZoneDeTexte
+        Me.dtpr_reference_affectation = New Reflex.ETQ_Image
+        Me.ongletprinc.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        Me.Tableau2.SuspendLayout()
+        CType(Me.dtpr_reference_affectation, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ongletprinc
+        '
+        Me.ongletprinc.Controls.Add(Me.TabPage1)
+        Me.ongletprinc.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ongletprinc.Location = New System.Drawing.Point(0, 0)
+        Me.ongletprinc.Name = "ongletprinc"
+        Me.ongletprinc.SelectedIndex = 0
+        Me.ongletprinc.Size = New System.Drawing.Size(292, 86)
+        Me.ongletprinc.TabIndex = 0
+        '
+        'TabPage1
+        '
+        Me.TabPage1.Controls.Add(Me.Tableau2)
+        Me.TabPage1.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage1.Name = "TabPage1"
+        Me.TabPage1.Size = New System.Drawing.Size(284, 60)
+        Me.TabPage1.TabIndex = 0
+        Me.TabPage1.Text = "Transfert"
+        Me.TabPage1.UseVisualStyleBackColor = True
+        '
+        'Tableau2
+        '
+        Me.Tableau2.Controls.Add(Me.zdtpr_date_fin_up)
+        Me.Tableau2.Controls.Add(Me.dtpr_reference_affectation)
+        Me.Tableau2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Tableau2.Location = New System.Drawing.Point(0, 0)
+        Me.Tableau2.Name = "Tableau2"
+        Me.Tableau2.Size = New System.Drawing.Size(284, 60)
+        Me.Tableau2.TabIndex = 0
+        '
+        'zdtpr_date_fin_up
+        '
+        Me.zdtpr_date_fin_up.Location = New System.Drawing.Point(12, 20)
+        Me.zdtpr_date_fin_up.Name = "zdtpr_date_fin_up"
+        Me.zdtpr_date_fin_up.Size = New System.Drawing.Size(100, 20)
+        Me.zdtpr_date_fin_up.TabIndex = 0
+        '
+        'dtpr_reference_affectation
+        '
+        Me.dtpr_reference_affectation.Location = New System.Drawing.Point(118, 20)
+        Me.dtpr_reference_affectation.Name = "dtpr_reference_affectation"
+        Me.dtpr_reference_affectation.Size = New System.Drawing.Size(20, 20)
+        Me.dtpr_reference_affectation.TabIndex = 1
+        Me.dtpr_reference_affectation.TabStop = False
+        '
+        'Frm_edtTransfert
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(292, 86)
+        Me.Controls.Add(Me.ongletprinc)
+        Me.Name = "Frm_edtTransfert"
+        Me.Text = "Transfert PROSPER"
+        Me.ongletprinc.ResumeLayout(False)
+        Me.TabPage1.ResumeLayout(False)
+        Me.Tableau2.ResumeLayout(False)
+        Me.Tableau2.PerformLayout()
+        CType(Me.dtpr_reference_affectation, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
     Friend WithEvents Tableau2 As Reflex.Tableau
     Friend WithEvents Libellé13 As Reflex.Libellé
     Friend WithEvents Libellé14 As Reflex.Libellé
@@ -321,4 +398,6 @@ Partial Class Frm_edtTransfert
     Friend WithEvents Libellé156 As Reflex.Libellé
     Friend WithEvents zdttr_libelle1 As Reflex.Etiquette
     Friend WithEvents Libellé149 As Reflex.Libellé
+    Friend WithEvents ongletprinc As Reflex.Onglet
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
 End Class

@@ -114,4 +114,36 @@ Public Class Frm_edtTransfert
 
 #End Region
 
+#Region "Fonctions"
+
+    ''' <summary>
+    ''' Transfert complet de PROSPER vers Reflex (voir crmt_requetes_Light) ; True s'il est validé.
+    ''' </summary>
+    Private Function transfert_PROSPER() As Boolean
+        Return crmt_requetes_Light.transfert_PROSPER(False)
+    End Function
+
+    ''' <summary>
+    ''' Requête de contrôle lue sur la base de l'hôte : une ligne (clé, message) quand la durée à
+    ''' transférer, clé duree_finale du registre crms_registre, manque ou est vide ; aucune sinon.
+    ''' </summary>
+    Private Function test_duree_finale() As String
+        Return "SELECT 'duree_finale', 'Renseignez la durée finale (clé duree_finale de crms_registre) avant le traitement.'" & _
+            " WHERE NOT EXISTS (SELECT valeur FROM crms_registre WHERE cle = 'duree_finale' AND valeur <> '')"
+    End Function
+
+    ''' <summary>
+    ''' Contrôle de l'intervalle des dates : la date de fin saisie, quand il y en a une, doit être une
+    ''' date qui ne dépasse pas la date du jour ; sinon elle est effacée après un message.
+    ''' </summary>
+    Private Function CtlDate_Interval() As Boolean
+        If Me.ESTVIDE(zdtpr_date_fin_up.Text) Then Return True
+        If IsDate(zdtpr_date_fin_up.Text) AndAlso CDate(zdtpr_date_fin_up.Text) <= Date.Today Then Return True
+        MsgBox("La date de fin doit être une date au plus tard le " & Date.Today.ToShortDateString, MsgBoxStyle.Exclamation, Me.Text)
+        zdtpr_date_fin_up.Text = ""
+        Return False
+    End Function
+
+#End Region
+
 End Class
