@@ -6,7 +6,7 @@ Module Main
 
         Dim args_texte As String = ""
         Dim tabAction As New List(Of Action)
-        Dim frm As New frmPatch
+        Dim frm As frmPatch = My.Forms.frmPatch
         Dim Sortie As String = ""
         Dim rex As Reflex_Client = Nothing
         ' Any argument switches to console mode. Without arguments the settings window opens as a

@@ -751,6 +751,7 @@ FinLecture:
 
     Public Function Controle_Structure(ByVal cnxBase As claSQLConnection) As Boolean
         Dim sqlCMD As SqlCommand = cnxBase.SQLConnection.CreateCommand
+        sqlCMD.Transaction = cnxBase.SQLTransaction
         Dim blnExiste As Boolean = False
         Dim s As String
 
@@ -795,6 +796,7 @@ FinLecture:
         Dim lst As New List(Of String)
 
         Dim sqlCMD As SqlCommand = cnxBase.SQLConnection.CreateCommand
+        sqlCMD.Transaction = cnxBase.SQLTransaction
 
         sqlCMD.CommandText = "select column_name, data_type, character_maximum_length " + _
                                "from information_schema.columns " + _
