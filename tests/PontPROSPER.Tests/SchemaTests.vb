@@ -8,31 +8,8 @@ Imports Calrevo.Data
 ''' Server dans un catalogue neuf, puis une part de C4 : Reflex_Client écrit la catégorie « non
 ''' renseigné » et copie les critères clients de PROSPER (CGRCLI) dans crmk_stat_1.
 ''' </summary>
+<Collection("Reglages")> _
 Public Class SchemaTests
-
-    Private Function Base(ByVal script As String) As claSQLConnection
-        Dim cnx As New claSQLConnection
-        cnx.DataSourceName = Banc.Serveur()
-        cnx.DataBaseName = "SCHEMA_" & Guid.NewGuid.ToString("N")
-        cnx.UserId = "tests"
-        cnx.UserPassword = "tests"
-        Assert.True(cnx.Open())
-        Dim chemin As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "002_PontPROSPER", "sql", script)
-        For Each lot As String In Regex.Split(File.ReadAllText(chemin), "^GO\s*$", RegexOptions.Multiline)
-            If lot.Trim <> "" Then Call New SqlCommand(lot, cnx.SQLConnection).ExecuteNonQuery()
-        Next
-        Return cnx
-    End Function
-
-    Private Function Lire(ByVal cnx As claSQLConnection, ByVal sql As String) As String
-        Dim lu As New List(Of String)
-        Using rdr As SqlDataReader = New SqlCommand(sql, cnx.SQLConnection).ExecuteReader
-            While rdr.Read
-                lu.Add(rdr(0) & "=" & rdr(1))
-            End While
-        End Using
-        Return String.Join(";", lu.ToArray)
-    End Function
 
     <Fact()> _
     Public Sub Schemas_Charges_ParametresCopies()
