@@ -1,6 +1,5 @@
 Imports System.Data.SqlClient
 Imports System.IO
-Imports System.Text.RegularExpressions
 Imports Calrevo.Data
 
 ''' <summary>
