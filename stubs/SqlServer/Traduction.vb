@@ -268,7 +268,12 @@ Public Module Traduction
                 Case "I"c
                     s.Add(Guillemets(t.Texte))
                 Case "C"c
-                    s.Add(Regex.Replace(t.Texte, "^'(\d{4})/(\d\d)/(\d\d)", "'$1-$2-$3"))
+                    Dim tirets As String = Regex.Replace(t.Texte, "^'(\d{4})/(\d\d)/(\d\d)", "'$1-$2-$3")
+                    ' comparée à une colonne, la date garde ses barres si la colonne est un texte qui les a
+                    If tirets <> t.Texte AndAlso i - 2 >= d AndAlso "=<>".Contains(j(i - 1).Texte(0)) AndAlso "MI".Contains(j(i - 2).Genre) Then
+                        tirets = "(CASE WHEN instr(" & Guillemets(j(i - 2).Texte) & ", '/') THEN " & t.Texte & " ELSE " & tirets & " END)"
+                    End If
+                    s.Add(tirets)
                 Case "P"c
                     s.Add(If(m = "@@IDENTITY", "last_insert_rowid()", If(m = "@@ROWCOUNT", "changes()", t.Texte)))
                 Case "S"c
