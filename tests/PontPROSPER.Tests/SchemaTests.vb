@@ -8,9 +8,10 @@ Imports Calrevo.Data
 ''' Server dans un catalogue neuf, puis une part de C4 : Reflex_Client écrit la catégorie « non
 ''' renseigné » et copie les critères clients de PROSPER (CGRCLI) dans crmk_stat_1.
 ''' </summary>
+<Collection("Reglages")> _
 Public Class SchemaTests
 
-    Private Function Base(ByVal script As String) As claSQLConnection
+    Friend Shared Function Base(ByVal script As String) As claSQLConnection
         Dim cnx As New claSQLConnection
         cnx.DataSourceName = Banc.Serveur()
         cnx.DataBaseName = "SCHEMA_" & Guid.NewGuid.ToString("N")
@@ -24,7 +25,7 @@ Public Class SchemaTests
         Return cnx
     End Function
 
-    Private Function Lire(ByVal cnx As claSQLConnection, ByVal sql As String) As String
+    Friend Shared Function Lire(ByVal cnx As claSQLConnection, ByVal sql As String) As String
         Dim lu As New List(Of String)
         Using rdr As SqlDataReader = New SqlCommand(sql, cnx.SQLConnection).ExecuteReader
             While rdr.Read
