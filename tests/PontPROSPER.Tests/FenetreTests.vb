@@ -190,4 +190,81 @@ Public Class FenetreTests
         Assert.Equal("Désirez-vous quitter l'application?", m_Messages.Last)
     End Sub
 
+    <Fact()> _
+    Public Sub W3_Utilisation_SynchroniseAbandonneEfface()
+        Dim f As frmPatch = Ouvrir(True)
+        Executer(m_Prosper, "UPDATE DEVISOPT SET A_TRANSFERER = 0 WHERE NUMERO_DE_DEVIS = 'D001'")
+        ' Mettre à jour, confirmé : les devis nouveaux ou modifiés et les sociétés ; douze sociétés donnent l'estimation
+        m_Reponses.Enqueue(DialogResult.Yes)
+        f.cmdMAJ.PerformClick()
+        Assert.Equal("Le transfert est terminé !", m_Messages.Last)
+        Assert.Equal("Traitement terminé", f.lblMessage.Text)
+        Assert.StartsWith("Estimation : 0 Heures 0 Minutes ", f.lblEstimation.Text)
+        Assert.StartsWith("Temps écoulé : 0 Heures 0 Minutes ", f.lblTemp_Ecoule.Text)
+        Assert.Equal("D002=C01", SchemaTests.Lire(m_Reflex, "SELECT num_devis, cod_societe FROM crmk_devis"))
+        Assert.Equal("C12=Société 12", SchemaTests.Lire(m_Reflex, "SELECT cod_societe, lib_societe FROM crmk_societe WHERE cod_societe = 'C12'"))
+        Assert.Equal("D001=False;D002=False", SchemaTests.Lire(m_Prosper, "SELECT NUMERO_DE_DEVIS, A_TRANSFERER FROM DEVISOPT ORDER BY NUMERO_DE_DEVIS"))
+        ' Abandonner, confirmé, quand le traitement suivant en vient aux devis : rien n'est gardé
+        Executer(m_Prosper, "UPDATE DEVISOPT SET A_TRANSFERER = 1 WHERE NUMERO_DE_DEVIS = 'D001'")
+        m_Reponses.Enqueue(DialogResult.Yes)
+        m_Reponses.Enqueue(DialogResult.Yes)
+        AddHandler f.lblMessage.TextChanged, Sub() If f.lblMessage.Text.StartsWith("Transfert des devis : Collecte") Then f.btnAbandon.PerformClick()
+        f.cmdMAJ.PerformClick()
+        Assert.Contains("Désirez-vous abadndonner le traitement en cours ?", m_Messages)
+        Assert.StartsWith("Erreur lors de la création des devis", m_Messages.Last)
+        Assert.Equal("D002=C01", SchemaTests.Lire(m_Reflex, "SELECT num_devis, cod_societe FROM crmk_devis"))
+        Assert.Equal("D001=True;D002=False", SchemaTests.Lire(m_Prosper, "SELECT NUMERO_DE_DEVIS, A_TRANSFERER FROM DEVISOPT ORDER BY NUMERO_DE_DEVIS"))
+        ' Effacer tout, confirmé : Reflex vidé, tout repart à transférer
+        m_Reponses.Enqueue(DialogResult.Yes)
+        f.cmdEfface.PerformClick()
+        Assert.Equal("Suppression des données terminée", m_Messages.Last)
+        Assert.Equal("0=0", SchemaTests.Lire(m_Reflex, "SELECT (SELECT COUNT(*) FROM crmk_devis), (SELECT COUNT(*) FROM crmk_societe)"))
+        Assert.Equal("D001=True;D002=True", SchemaTests.Lire(m_Prosper, "SELECT NUMERO_DE_DEVIS, A_TRANSFERER FROM DEVISOPT ORDER BY NUMERO_DE_DEVIS"))
+    End Sub
+
+    <Fact()> _
+    Public Sub W4_Journal_AfficheLeJournalDuJour()
+        Dim f As frmPatch = Ouvrir(True)
+        m_Reponses.Enqueue(DialogResult.Yes)
+        f.cmdEfface.PerformClick()
+        Dim objets As New List(Of String)
+        m_Dialogue = Sub(d As Form)
+                         Dim journal As FrmLog = DirectCast(d, FrmLog)
+                         journal.btnAffiche.PerformClick()
+                         For Each ligne As DataGridViewRow In journal.dtgJournal.Rows
+                             objets.Add(CStr(ligne.Cells("Objet").Value))
+                         Next
+                         journal.Close()
+                     End Sub
+        f.btnJournal.PerformClick()
+        Assert.Contains("Début de suppression des données", objets)
+        Assert.Contains("Fin de suppression des données", objets)
+    End Sub
+
+    <Fact()> _
+    Public Sub W5_APropos_InformationsEtParametrage()
+        Dim f As frmPatch = Ouvrir(True)
+        File.WriteAllText(Path.Combine(m_Dossier, "Parametrage.txt"), "Serveur Reflex : ERP_HOST")
+        Dim vu As New List(Of String)
+        m_Dialogue = Sub(d As Form)
+                         If TypeOf d Is frmAPropos Then
+                             DirectCast(d, frmAPropos).btn_Configurer.PerformClick()
+                             DirectCast(d, frmAPropos).btn_Infos.PerformClick()
+                             DirectCast(d, frmAPropos).btn_Fermer.PerformClick()
+                         ElseIf TypeOf d Is frmInfos Then
+                             With DirectCast(d, frmInfos)
+                                 vu.Add(String.Join("|", .txt_Nom_Serveur_Prosper.BoxText, .txt_Nom_Base_Prosper.BoxText, .txt_Nom_Serveur_Reflex.BoxText, _
+                                     .txt_Nom_Base_Reflex.BoxText, .chk_CubeDevis.Checked, .chk_CubeFacture.Checked, .txt_Version_Reflex.BoxText, .txt_Version_Prosper.BoxText))
+                                 .btn_OK.PerformClick()
+                             End With
+                         Else
+                             vu.Add(DirectCast(d, frmParametrage).txtParametrage.Text)
+                             DirectCast(d, frmParametrage).btn_OK.PerformClick()
+                         End If
+                     End Sub
+        f.ts_mnu_APropos.PerformClick()
+        Assert.Equal(New String() {String.Join("|", Banc.Serveur(), m_Prosper.DataBaseName, Banc.Serveur(), m_Reflex.DataBaseName, "True|False|2.3.1|172"), _
+            "Serveur Reflex : ERP_HOST"}, vu)
+    End Sub
+
 End Class
