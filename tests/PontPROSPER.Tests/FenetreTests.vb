@@ -181,6 +181,12 @@ Public Class FenetreTests
         Assert.Contains("Suppression effectuée", m_Messages)
         Assert.Equal("", SchemaTests.Lire(m_Reflex, "SELECT num_devis, cod_societe FROM crmk_devis"))
         Assert.Equal("D001=True;D002=True", SchemaTests.Lire(m_Prosper, "SELECT NUMERO_DE_DEVIS, A_TRANSFERER FROM DEVISOPT ORDER BY NUMERO_DE_DEVIS"))
+        ' Recalculer encore, mais « Abandon », confirmé, quand vient le tour des devis : rien n'est gardé
+        m_Reponses.Enqueue(DialogResult.Yes)
+        AddHandler f.lblMessageConfig.TextChanged, Sub() If f.lblMessageConfig.Text.StartsWith("Transfert des devis : Collecte") Then f.cmdAnnulConfig.PerformClick()
+        f.cmdMAJConf.PerformClick()
+        Assert.StartsWith("Erreur lors de la création des devis", m_Messages.Last)
+        Assert.Equal("", SchemaTests.Lire(m_Reflex, "SELECT num_devis, cod_societe FROM crmk_devis"))
         ' Détacher, confirmé ; Quitter, refusé
         m_Reponses.Enqueue(DialogResult.Yes)
         f.cmdEnrOptions.PerformClick()
