@@ -34,7 +34,7 @@ Public Class FenetreTests
     End Sub
 
     ''' <summary>Une ligne de p_Table : les colonnes nommées (nom, valeur, ...) prennent leur valeur, les
-    ''' autres '' ou 0 (PROSPER n'a pas de NULL), Id excepté.</summary>
+    ''' autres '' ou 0, Id excepté (les DataSets typés des lectures refusent NULL).</summary>
     Private Shared Sub Ligne(ByVal cnx As claSQLConnection, ByVal p_Table As String, ByVal ParamArray p_Valeurs() As Object)
         Dim t As New DataTable
         Call New SqlDataAdapter("SELECT * FROM " & p_Table & " WHERE 1 = 0", cnx.SQLConnection).Fill(t)
