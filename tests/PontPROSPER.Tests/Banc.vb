@@ -30,6 +30,30 @@ Public Module Banc
         Return cnx
     End Function
 
+    ''' <summary>
+    ''' La structure que pose le contrôle -str (frmPatch.Controle_Structure) : A_TRANSFERER sur les
+    ''' quatre tables de pièces, DEVISOPT.Id.
+    ''' </summary>
+    Public Sub Structure_Controlee(ByVal cnx As claSQLConnection)
+        For Each table As String In New String() {"CLIENTS", "DEVISOPT", "DOSSIERS8", "FACTURES"}
+            Call New SqlCommand("ALTER TABLE " & table & " ADD A_TRANSFERER bit NOT NULL CONSTRAINT DF_" & table & "_A_TRANSFERER DEFAULT 1", cnx.SQLConnection).ExecuteNonQuery()
+        Next
+        Call New SqlCommand("ALTER TABLE DEVISOPT ADD [Id] [bigint] IDENTITY(1,1) NOT NULL", cnx.SQLConnection).ExecuteNonQuery()
+    End Sub
+
+    ''' <summary>
+    ''' Un dossier neuf avec p_sSociete/FDEVOPT/PARAM.DAT, que Reflex_Client lit à sa création sous les
+    ''' réglages PROSPER9 « Répertoire de base »/Nom et « Société active »/Répertoire, ici posés.
+    ''' </summary>
+    Public Function DossierProsper(ByVal p_sSociete As String) As String
+        Dim dossier As String = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(Path.Combine(dossier, p_sSociete, "FDEVOPT"))
+        File.WriteAllText(Path.Combine(dossier, p_sSociete, "FDEVOPT", "PARAM.DAT"), "")
+        SaveSetting("PROSPER9", "Répertoire de base", "Nom", dossier)
+        SaveSetting("PROSPER9", "Société active", "Répertoire", p_sSociete)
+        Return dossier
+    End Function
+
     ''' <summary>Les lignes lues, leurs champs joints par "=", les lignes par ";".</summary>
     Public Function Lire(ByVal cnx As claSQLConnection, ByVal sql As String) As String
         Dim lu As New List(Of String)

@@ -16,7 +16,7 @@ Public Class FenetreTests
 
     Private m_Prosper As claSQLConnection
     Private m_Reflex As claSQLConnection
-    Private m_Dossier As String = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString("N"))
+    Private m_Dossier As String
     Private m_Courant As String = Directory.GetCurrentDirectory
     Private m_Fenetre As frmPatch
     Private WithEvents m_Minuteur As New Timer With {.Interval = 100}
@@ -43,10 +43,7 @@ Public Class FenetreTests
     Private Function Ouvrir(ByVal p_Attachees As Boolean) As frmPatch
         m_Prosper = Banc.Base("prosper.sql")
         m_Reflex = Banc.Base("reflex_client.sql")
-        For Each table As String In New String() {"CLIENTS", "DEVISOPT", "DOSSIERS8", "FACTURES"}
-            Executer(m_Prosper, "ALTER TABLE " & table & " ADD A_TRANSFERER bit NOT NULL CONSTRAINT DF_" & table & "_A_TRANSFERER DEFAULT 1")
-        Next
-        Executer(m_Prosper, "ALTER TABLE DEVISOPT ADD [Id] [bigint] IDENTITY(1,1) NOT NULL")
+        Banc.Structure_Controlee(m_Prosper)
         Executer(m_Prosper, "INSERT INTO PARAMDIVERS (CHAPITRE, CLE, VALEUR) VALUES ('Niveau de version', '', '172')")
         Executer(m_Reflex, "INSERT INTO crms_registre (cle, valeur) VALUES ('version_base_cube', '2.3.1') " & _
             "INSERT INTO crms_registre (cle, valeur) VALUES ('cli_type', 'prosper') " & _
@@ -70,11 +67,8 @@ Public Class FenetreTests
                 "DETAIL_DU_DEVIS", MemoTests.MemoDevis("120"), "DONNEES_DIVERSES", diverses, "QUANTITE_DEVISEE", 1000, "A_TRANSFERER", True)
         Next
 
-        Directory.CreateDirectory(Path.Combine(m_Dossier, m_Prosper.DataBaseName, "FDEVOPT"))
-        File.WriteAllText(Path.Combine(m_Dossier, m_Prosper.DataBaseName, "FDEVOPT", "PARAM.DAT"), "")
+        m_Dossier = Banc.DossierProsper(m_Prosper.DataBaseName)
         SaveSetting("Reflex_Prosper", "Prosper", "Serveur", Banc.Serveur())
-        SaveSetting("PROSPER9", "Société active", "Répertoire", m_Prosper.DataBaseName)
-        SaveSetting("PROSPER9", "Répertoire de base", "Nom", m_Dossier)
         Directory.SetCurrentDirectory(m_Dossier)
         m_Minuteur.Start()
         m_Fenetre = New frmPatch

@@ -18,12 +18,7 @@ Public Class SchemaTests
             "INSERT INTO CGRCLI (NUM_CRITERE, CODE_DE_REGROUPEMENT, LIBELLE) VALUES ('1', '', 'Sans code') " & _
             "INSERT INTO CGRCLI (NUM_CRITERE, CODE_DE_REGROUPEMENT, LIBELLE) VALUES ('2', 'B2', 'Autre critère')", prosper.SQLConnection).ExecuteNonQuery()
 
-        ' Reflex_Client lit PARAM.DAT à sa création, sous les dossiers que donnent les réglages PROSPER9.
-        Dim dossier As String = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString("N"))
-        Directory.CreateDirectory(Path.Combine(dossier, "SOC", "FDEVOPT"))
-        File.WriteAllText(Path.Combine(dossier, "SOC", "FDEVOPT", "PARAM.DAT"), "")
-        SaveSetting("PROSPER9", "Répertoire de base", "Nom", dossier)
-        SaveSetting("PROSPER9", "Société active", "Répertoire", "SOC")
+        DossierProsper("SOC")
         Dim rex As New Reflex_Client
         reflex.BeginTransaction()
         rex.CnxReflexClient = reflex

@@ -1,6 +1,4 @@
-Imports System.Data.SqlClient
-Imports System.IO
-Imports System.Text.RegularExpressions
+Imports Calrevo.Data
 Imports PontPROSPER
 Imports Reflex
 Imports Reflex.Data
@@ -13,26 +11,9 @@ Imports Reflex.Data
 <Collection("Reglages")> _
 Public Class TransfertHebergeTests
 
-    Private Function Base(ByVal script As String) As String
-        Dim chaine As String = "Data Source=" & Banc.Serveur() & ";Initial Catalog=H1_" & Guid.NewGuid.ToString("N") & ";User ID=tests;Password=tests"
-        Dim chemin As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "002_PontPROSPER", "sql", script)
-        For Each lot As String In Regex.Split(File.ReadAllText(chemin), "^GO\s*$", RegexOptions.Multiline)
-            If lot.Trim <> "" Then Executer(chaine, lot)
-        Next
-        Return chaine
-    End Function
-
-    Private Function Executer(ByVal chaine As String, ByVal sql As String) As String
-        Dim lu As New List(Of String)
-        Using cnx As New SqlConnection(chaine)
-            cnx.Open()
-            Using rdr As SqlDataReader = New SqlCommand(sql, cnx).ExecuteReader
-                While rdr.Read
-                    lu.Add(rdr(0) & If(rdr.FieldCount > 1, "=" & rdr(1), ""))
-                End While
-            End Using
-        End Using
-        Return String.Join(";", lu.ToArray)
+    ''' <summary>La chaîne de connexion d'un catalogue de Banc, que l'hôte tient en réglage.</summary>
+    Private Function Chaine(ByVal cnx As claSQLConnection) As String
+        Return "Data Source=" & cnx.DataSourceName & ";Initial Catalog=" & cnx.DataBaseName & ";User ID=tests;Password=tests"
     End Function
 
     ''' <summary>
@@ -43,25 +24,15 @@ Public Class TransfertHebergeTests
     <InlineData("", "C01=Imprimerie Durand;C02=Cartonnages Martin;n_r=[Non renseigné]", "n_r")> _
     <InlineData("LIGHT", "C01=Imprimerie Durand;n_r=[Non renseigné]", "")> _
     Public Sub Validation_TransfereLesSocietes(ByVal mode As String, ByVal societes As String, ByVal categories As String)
-        Dim prosper As String = Base("prosper.sql")
-        Dim reflex As String = Base("reflex_client.sql")
-        For Each table As String In New String() {"CLIENTS", "DEVISOPT", "DOSSIERS8", "FACTURES"}
-            Executer(prosper, "ALTER TABLE " & table & " ADD A_TRANSFERER bit NOT NULL CONSTRAINT DF_" & table & "_A_TRANSFERER DEFAULT 1")
-        Next
-        Executer(prosper, "ALTER TABLE DEVISOPT ADD [Id] [bigint] IDENTITY(1,1) NOT NULL")
-        Dim zeros As String = String.Join(", ", Enumerable.Repeat("0", Executer(prosper, "SELECT count(*) FROM information_schema.columns WHERE table_name = 'CLIENTS'")).ToArray)
-        Executer(prosper, "INSERT INTO CLIENTS VALUES (" & zeros & ") " & _
-            "UPDATE CLIENTS SET CODE = 'C01', RAISON_SOCIALE_FACTURATION = 'Imprimerie Durand', A_TRANSFERER = 1 WHERE CODE = '0' " & _
-            "INSERT INTO CLIENTS VALUES (" & zeros & ") " & _
-            "UPDATE CLIENTS SET CODE = 'C02', RAISON_SOCIALE_FACTURATION = 'Cartonnages Martin' WHERE CODE = '0'")
-        Dim dossier As String = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString("N"))
-        Directory.CreateDirectory(Path.Combine(dossier, "SOC", "FDEVOPT"))
-        File.WriteAllText(Path.Combine(dossier, "SOC", "FDEVOPT", "PARAM.DAT"), "")
-        SaveSetting("PROSPER9", "Répertoire de base", "Nom", dossier)
-        SaveSetting("PROSPER9", "Société active", "Répertoire", "SOC")
+        Dim prosper As claSQLConnection = Base("prosper.sql")
+        Dim reflex As claSQLConnection = Base("reflex_client.sql")
+        Structure_Controlee(prosper)
+        Inserer(prosper, "CLIENTS", "CODE", "C01", "RAISON_SOCIALE_FACTURATION", "Imprimerie Durand", "A_TRANSFERER", True)
+        Inserer(prosper, "CLIENTS", "CODE", "C02", "RAISON_SOCIALE_FACTURATION", "Cartonnages Martin", "A_TRANSFERER", False)
+        DossierProsper("SOC")
 
-        Store.ConnexionReflex = reflex
-        dblmrxd_commun.ConnexionProsper = prosper
+        Store.ConnexionReflex = Chaine(reflex)
+        dblmrxd_commun.ConnexionProsper = Chaine(prosper)
         PGL_ER_PRSVR.DO_TRANSF_PROS = Nothing
         Store.Parameter("DO_TRANSF_PROS") = mode
         Using f As New Frm_edtTransfert
@@ -70,14 +41,14 @@ Public Class TransfertHebergeTests
             Assert.True(f.ValiderFiche())
         End Using
 
-        Assert.Equal(societes, Executer(reflex, "SELECT cod_societe, lib_societe FROM crmk_societe ORDER BY cod_societe"))
-        Assert.Equal(categories, Executer(reflex, "SELECT cod_categorie FROM crmk_categorie"))
-        Assert.Equal("C01=False;C02=False", Executer(prosper, "SELECT CODE, A_TRANSFERER FROM CLIENTS ORDER BY CODE"))
+        Assert.Equal(societes, Lire(reflex, "SELECT cod_societe, lib_societe FROM crmk_societe ORDER BY cod_societe"))
+        Assert.Equal(categories, Lire(reflex, "SELECT cod_categorie FROM crmk_categorie"))
+        Assert.Equal("C01=False;C02=False", Lire(prosper, "SELECT CODE, A_TRANSFERER FROM CLIENTS ORDER BY CODE"))
     End Sub
 
     <Fact()> _
     Public Sub Traitement_DureeNonDefinie_Annule()
-        Dim reflex As String = Base("reflex_client.sql")
+        Dim reflex As claSQLConnection = Base("reflex_client.sql")
         Dim titre As String = Nothing
         Dim minuterie As New Timer With {.Interval = 100}
         ' ferme la boîte de message du blocage
@@ -86,13 +57,13 @@ Public Class TransfertHebergeTests
                                            If boite.GetType.Name = "MessageBoxForm" Then titre = boite.Text : boite.Close()
                                        Next
                                    End Sub
-        Store.ConnexionReflex = reflex
+        Store.ConnexionReflex = Chaine(reflex)
         Using f As New Frm_edtTransfert
             minuterie.Start()
             Assert.False(f.Traiter())
             minuterie.Stop()
             Assert.Equal("La durée à transférer n'est pas définie", titre)
-            Executer(reflex, "INSERT INTO crms_registre (cle, valeur) VALUES ('duree_finale', '12')")
+            Inserer(reflex, "crms_registre", "cle", "duree_finale", "valeur", "12")
             Assert.True(f.Traiter())
         End Using
     End Sub
