@@ -465,7 +465,6 @@ Partial Public Class Reflex_Client
                                     rowFactureRempl.cod_famille = M_NR
                                     rowFactureRempl.cod_sous_famille = M_NR
                             End Select
-                            myDetail = Nothing
                         Else
                             rowFactureRempl.cod_famille = M_NR
                             rowFactureRempl.cod_sous_famille = M_NR
@@ -780,7 +779,6 @@ Partial Public Class Reflex_Client
                                     rowFactureRempl.cod_famille = M_NR
                                     rowFactureRempl.cod_sous_famille = M_NR
                             End Select
-                            myDetail = Nothing
                         Else
                             rowFactureRempl.cod_famille = M_NR
                             rowFactureRempl.cod_sous_famille = M_NR
