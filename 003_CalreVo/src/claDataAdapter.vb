@@ -7,17 +7,20 @@ Namespace Calrevo.Data
     ''' Adaptateur d'une table : Fill lit SelectText dans la table du DataSet, Update y écrit les lignes
     ''' ajoutées, modifiées et supprimées. Chaque commande se joint à la transaction ouverte de la
     ''' connexion. Les commandes d'écriture sont bâties sur les colonnes de la DataTable ; les lignes
-    ''' sont retrouvées par les paramètres where s'il y en a, sinon par la clé primaire.
+    ''' sont retrouvées par les paramètres where s'il y en a, sinon par la clé primaire. Le UPDATE
+    ''' d'une ligne modifiée n'écrit que les colonnes dont la valeur a changé.
     ''' </summary>
     Public MustInherit Class claDataAdapter
 
 #Region " Membres "
 
         Private m_Connexion As claSQLConnection
-        Private m_Adapter As New SqlDataAdapter
+        Private WithEvents m_Adapter As New SqlDataAdapter
         Private m_Table As DataTable
         Private m_NomTable As String = ""
         Private m_ParametresWhere As New List(Of SqlParameter)
+        Private m_Affectations As New Dictionary(Of String, String)
+        Private m_sConditions As String = ""
         Private m_ErrorMsg As String = ""
 
 #End Region
@@ -109,7 +112,6 @@ Namespace Calrevo.Data
             Dim l_ColonnesCles As New List(Of String)
             Dim l_Colonnes As New List(Of String)
             Dim l_Valeurs As New List(Of String)
-            Dim l_Affectations As New List(Of String)
             Dim l_Conditions As New List(Of String)
             Dim l_Insert As New SqlCommand
             Dim l_Update As New SqlCommand
@@ -139,15 +141,16 @@ Namespace Calrevo.Data
                 ' Les colonnes de la clé restent : elles désignent la ligne (un Id IDENTITY ne se
                 ' modifie pas).
                 If Not l_ColonnesCles.Contains(l_sNom.ToUpper) Then
-                    l_Affectations.Add("[" & l_sNom & "] = @" & l_sNom)
+                    m_Affectations(l_sNom) = "[" & l_sNom & "] = @" & l_sNom
                     l_Update.Parameters.Add(Parametre("@" & l_sNom, l_sNom, l_Type, False))
                 End If
             Next
 
             l_Insert.CommandText = "INSERT INTO [" & m_NomTable & "] (" & String.Join(", ", l_Colonnes.ToArray) & ") VALUES (" & String.Join(", ", l_Valeurs.ToArray) & ")"
             m_Adapter.InsertCommand = l_Insert
+            m_sConditions = String.Join(" AND ", l_Conditions.ToArray)
             If l_Cles.Count > 0 Then
-                l_Update.CommandText = "UPDATE [" & m_NomTable & "] SET " & String.Join(", ", l_Affectations.ToArray) & " WHERE " & String.Join(" AND ", l_Conditions.ToArray)
+                l_Update.CommandText = "UPDATE [" & m_NomTable & "] SET " & String.Join(", ", m_Affectations.Values) & " WHERE " & m_sConditions
                 l_Delete.CommandText = "DELETE FROM [" & m_NomTable & "] WHERE " & String.Join(" AND ", l_Conditions.ToArray)
                 m_Adapter.UpdateCommand = l_Update
                 m_Adapter.DeleteCommand = l_Delete
@@ -186,6 +189,26 @@ Namespace Calrevo.Data
                 Return False
             End Try
         End Function
+
+        ''' <summary>
+        ''' Le UPDATE de la ligne ne garde que les colonnes dont la valeur a changé : les autres gardent
+        ''' ce que tient la base (une colonne typée plus étroite que la base n'y est pas réécrite).
+        ''' Une ligne sans valeur changée n'est pas écrite.
+        ''' </summary>
+        Private Sub m_Adapter_RowUpdating(ByVal sender As Object, ByVal e As SqlRowUpdatingEventArgs) Handles m_Adapter.RowUpdating
+            Dim l_Affectations As New List(Of String)
+
+            If e.StatementType <> StatementType.Update Then Return
+            For Each l_Affectation As KeyValuePair(Of String, String) In m_Affectations
+                If Not e.Row(l_Affectation.Key, DataRowVersion.Original).Equals(e.Row(l_Affectation.Key)) Then l_Affectations.Add(l_Affectation.Value)
+            Next
+            If l_Affectations.Count = 0 Then
+                e.Row.AcceptChanges()
+                e.Status = UpdateStatus.SkipCurrentRow
+            Else
+                e.Command.CommandText = "UPDATE [" & m_NomTable & "] SET " & String.Join(", ", l_Affectations.ToArray) & " WHERE " & m_sConditions
+            End If
+        End Sub
 
         ''' <summary>
         ''' Place les commandes sur la connexion et dans sa transaction du moment.

@@ -102,6 +102,23 @@ Public Class CalrevoDataTests
     End Sub
 
     ''' <summary>
+    ''' Le UPDATE d'une ligne modifiée n'écrit que ses valeurs changées : dsDevis type
+    ''' DEVISOPT.TAUX_DE_COMMISSION en Short, la base en float ; changer ETAT laisse 0,04 à la base.
+    ''' </summary>
+    <Fact()> _
+    Public Sub Modification_NEcritQueLesValeursChangees()
+        Dim cnx As claSQLConnection = Base("prosper.sql")
+        Structure_Controlee(cnx)
+        Inserer(cnx, "DEVISOPT", "NUMERO_DE_DEVIS", "D1", "ETAT", 1, "TAUX_DE_COMMISSION", 0.04)
+        Dim ds As New dsDevis
+        Dim ada As claDataAdapter = New claDataObjectProvider(cnx).NewGenericDataAdapter(ds.DEVISOPT)
+        ada.Fill(ds)
+        ds.DEVISOPT(0).ETAT = 3
+        Assert.True(ada.Update(ds), ada.ErrorMsg)
+        Assert.Equal("3=0.04", Banc.Lire(cnx, "SELECT ETAT, TAUX_DE_COMMISSION FROM DEVISOPT"))
+    End Sub
+
+    ''' <summary>
     ''' C10 : une étape échoue dans la transaction, qui est annulée ; ce qu'elle avait écrit disparaît.
     ''' </summary>
     <Fact()> _
