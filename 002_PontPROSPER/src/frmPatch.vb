@@ -932,9 +932,8 @@ FinLecture:
         m_blnLock = True
         m_curTab = ongGeneral.SelectedTab
         If MessageBox.Show("Confirmez-vous le lancement de la synchronisation des cubes ?", "Attention", _
-            MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then
+            MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1) = DialogResult.Yes AndAlso Connection(iCPt) Then
 
-            If Not Connection(iCPt) Then Exit Sub
             If iCPt = 5 Then m_TypeAction = 2
 
             If m_TypeAction > 0 Then

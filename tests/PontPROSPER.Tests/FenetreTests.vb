@@ -206,6 +206,26 @@ Public Class FenetreTests
     End Sub
 
     <Fact()> _
+    Public Sub W3_ConnexionEchouee_LaFenetreResteUtilisable()
+        Dim f As frmPatch = Ouvrir(True)
+        ' la base Reflex sur un port où rien ne répond
+        Executer(m_Prosper, "UPDATE PARAMDIVERS SET VALEUR = @p0 WHERE CHAPITRE = 'CUBE' AND CLE = 'ERP_HOST'", "127.0.0.1,1")
+        m_Reponses.Enqueue(DialogResult.Yes)
+        f.cmdMAJ.PerformClick()
+        Assert.EndsWith("Detail : Connection à la base ReflexClient impossible", m_Messages.Last)
+        Assert.True(f.cmdMAJ.Enabled)
+        Assert.True(f.cmdEfface.Enabled)
+        f.ongGeneral.SelectedTab = f.tabConfig
+        Assert.Same(f.tabConfig, f.ongGeneral.SelectedTab)
+        ' la base corrigée, de retour à l'onglet Utilisation, le même bouton transfère
+        Executer(m_Prosper, "UPDATE PARAMDIVERS SET VALEUR = @p0 WHERE CHAPITRE = 'CUBE' AND CLE = 'ERP_HOST'", Banc.Serveur())
+        f.ongGeneral.SelectedTab = f.tabUtilisation
+        m_Reponses.Enqueue(DialogResult.Yes)
+        f.cmdMAJ.PerformClick()
+        Assert.Equal("Le transfert est terminé !", m_Messages.Last)
+    End Sub
+
+    <Fact()> _
     Public Sub W4_Journal_AfficheLeJournalDuJour()
         Dim f As frmPatch = Ouvrir(True)
         m_Reponses.Enqueue(DialogResult.Yes)
