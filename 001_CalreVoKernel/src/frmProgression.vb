@@ -60,7 +60,7 @@ Public Class frmProgression
         txt_PourcentageProgression1.Top = bar_Progression1.Bottom + 3
         bar_Progression1.Value = 0
         lbl_TexteEtat1.Text = ""
-        lbl_TexteEtat1.Text = ""
+        txt_PourcentageProgression1.Text = ""
         bar_Progression2.Visible = False
         bar_Progression2.Value = 0
         lbl_TexteEtat2.Text = ""

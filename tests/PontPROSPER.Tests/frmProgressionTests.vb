@@ -44,6 +44,7 @@ Public Class frmProgressionTests
             Assert.False(Controle(frm, "lbl_Etat").Visible)
             Assert.False(Controle(frm, "bar_Progression2").Visible)
             Dim pct As Control = Controle(frm, "txt_PourcentageProgression1")
+            Assert.Equal("", pct.Text)
             Assert.Equal(pct.Bottom + 10, frm.Height)
         End Using
     End Sub
