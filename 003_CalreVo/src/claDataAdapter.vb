@@ -150,8 +150,8 @@ Namespace Calrevo.Data
             m_Adapter.InsertCommand = l_Insert
             m_sConditions = String.Join(" AND ", l_Conditions.ToArray)
             If l_Cles.Count > 0 Then
-                l_Update.CommandText = "UPDATE [" & m_NomTable & "] SET " & String.Join(", ", m_Affectations.Values) & " WHERE " & m_sConditions
-                l_Delete.CommandText = "DELETE FROM [" & m_NomTable & "] WHERE " & String.Join(" AND ", l_Conditions.ToArray)
+                ' Le texte du UPDATE est fait ligne par ligne (m_Adapter_RowUpdating).
+                l_Delete.CommandText = "DELETE FROM [" & m_NomTable & "] WHERE " & m_sConditions
                 m_Adapter.UpdateCommand = l_Update
                 m_Adapter.DeleteCommand = l_Delete
             End If
