@@ -198,7 +198,7 @@ Namespace Calrevo.Data
         Private Sub m_Adapter_RowUpdating(ByVal sender As Object, ByVal e As SqlRowUpdatingEventArgs) Handles m_Adapter.RowUpdating
             Dim l_Affectations As New List(Of String)
 
-            If e.StatementType <> StatementType.Update Then Return
+            If e.StatementType <> StatementType.Update OrElse e.Command Is Nothing Then Return
             For Each l_Affectation As KeyValuePair(Of String, String) In m_Affectations
                 If Not e.Row(l_Affectation.Key, DataRowVersion.Original).Equals(e.Row(l_Affectation.Key)) Then l_Affectations.Add(l_Affectation.Value)
             Next

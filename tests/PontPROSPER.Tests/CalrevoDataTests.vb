@@ -79,6 +79,7 @@ Public Class CalrevoDataTests
         ds.crmk_categorie(0).lib_categorie = "sans clé"
         Assert.False(ada.Update(ds))
         Assert.NotEqual("", ada.ErrorMsg)
+        Assert.Contains("UpdateCommand", ada.ErrorMsg)
 
         ds = New dscrmk_categorie
         ada = New claDataObjectProvider(cnx).NewGenericDataAdapter(ds.crmk_categorie)
