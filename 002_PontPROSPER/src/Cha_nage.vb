@@ -30,13 +30,14 @@ Friend Module Chaînage
         For I = LBound(TbTitres) To UBound(TbTitres)
             Titre = TbTitres(I, 0)
             If Titre <> Sauf Then
-                ' AppActivate fails when no window has this title; the error jumps to fini, so
+                ' AppActivate fails when no window has this title; the error is checked, so
                 ' stale entries are left out of the list.
-                On Error GoTo fini
+                On Error Resume Next
+                Err.Clear()
                 AppActivate(Titre)
-                S = S & "- " & Titre & vbLf
+                If Err.Number = 0 Then S = S & "- " & Titre & vbLf
                 On Error GoTo 0
-                ' Focus goes back to this application after each window that was found.
+                ' Focus goes back to this application after each title tried.
                 AppActivate(My.Application.Info.Title)
             End If
 fini:
