@@ -209,13 +209,13 @@ OuvrirConnexion:
 
 		' A nested call while one is running returns at once, for example when setting Zone.Text
 		' fires handlers.
-		If ModeFormatage Then GoTo fin_Format
+		If ModeFormatage Then Exit Sub
 		ModeFormatage = True
 
 		If Not IsNothing(Donnée) Then
 			Champ = Donnée
 		Else
-			Champ = Zone
+			Champ = Zone.Text
 		End If
 
 		i = InStr(CType(Zone.Tag, String), "Ft=")
@@ -301,7 +301,7 @@ OuvrirConnexion:
 
 		Else
 
-			Zone = CType(Champ, System.Windows.Forms.Control)
+			Zone.Text = CStr(Champ)
 
 		End If
 
@@ -332,7 +332,7 @@ err_Format:
 
 		' This uses the same Ft=" template as Formatage. It returns "" when the result is longer
 		' than the template, or when it is zero unless the template ends in k.
-		If IsNumeric(Donnée) Then Champ = Donnée Else Champ = Val(Zone.ToString)
+		If IsNumeric(Donnée) Then Champ = Donnée Else Champ = Val(Zone.Text)
 		i = InStr(CType(Zone.Tag, String), "Ft=")
 
 		If i > 0 Then
@@ -446,6 +446,7 @@ err_Format:
 			Else
 				typeEE = 1
 			End If
+			d_s.Close()
 			d_s = Nothing
 		End If
 
