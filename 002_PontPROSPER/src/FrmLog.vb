@@ -39,7 +39,7 @@ Public Class FrmLog
         If dtgJournal.Columns.Count = 5 Then
             ' Only the five-column journal layout is handled; the last column takes the space left
             ' after the other columns, the row headers and a fixed margin.
-            dtgJournal.Columns(4).Width = dtgJournal.Width - (dtgJournal.Columns(0).Width + dtgJournal.Columns(1).Width + dtgJournal.Columns(2).Width + dtgJournal.Columns(3).Width + Me.dtgJournal.RowHeadersWidth) - 25
+            dtgJournal.Columns(4).Width = Math.Max(dtgJournal.Columns(4).MinimumWidth, dtgJournal.Width - (dtgJournal.Columns(0).Width + dtgJournal.Columns(1).Width + dtgJournal.Columns(2).Width + dtgJournal.Columns(3).Width + Me.dtgJournal.RowHeadersWidth) - 25)
         End If
     End Sub
 
