@@ -71,6 +71,10 @@ Namespace ADODB
             m_SqlConnection.Open()
         End Sub
 
+        Public Sub Close()
+            m_SqlConnection.Close()
+        End Sub
+
     End Class
 
     Public Class [Property]

@@ -113,7 +113,7 @@ Module Lecture_Détail_Dossier
         Else
             ' When recalling a job, these three fields are consumed but not stored, so the current
             ' RefInterne, Vref and RefCommande are kept and the following fields stay aligned.
-            Input(9, NR) : Input(9, NR) : Input(9, NR)
+            NR = LineInput(9) : NR = LineInput(9) : NR = LineInput(9)
         End If
         Input(9, NR) : Input(9, NR) : Input(9, NR) : Input(9, NR) : Input(9, NR) : Input(9, NR) : Input(9, NR)
         TelephContactDoss = LineInput(9) : TelecopContactDoss = LineInput(9) : EmailContact = LineInput(9)
@@ -228,6 +228,7 @@ TraiteErreur:
             .Open("", CType(frmPatch.Connection_Prosper, Calrevo.Data.claDataConnection).UserId, CType(frmPatch.Connection_Prosper, Calrevo.Data.claDataConnection).UserPassword)
         End With
 
+        Try
         With rs4
             .Open(CommandeParamétrée(cn, "SELECT * FROM Bons_Commande WHERE numero_du_dossier=? ORDER BY numero_du_bon", Trim(N)), , CursorTypeEnum.adOpenForwardOnly, LockTypeEnum.adLockUnspecified)
             i = 0
@@ -260,6 +261,9 @@ TraiteErreur:
             Loop
             .Close()
         End With
+        Finally
+            cn.Close()
+        End Try
         rs4 = Nothing : rs5 = Nothing
     End Sub
 
