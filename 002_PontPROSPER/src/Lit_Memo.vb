@@ -42,7 +42,7 @@ Public Class Lit_Memo
         Dim Results() As DataRow
 
         If value.Trim <> "" Then
-            Results = datSortie.Select(Filtre & " = " & "'" & value & " '")
+            Results = datSortie.Select(Filtre & " = " & "'" & value.Replace("'", "''") & "'")
         Else
             Results = datSortie.Select()
         End If
@@ -92,15 +92,18 @@ Public Class Lit_Memo
             ' With no value, every invoice is read. The key column is also selected and added to
             ' the layout with blnFiltre set, so each row carries the key of its record.
             cmdSQL = "SELECT " & Champ & ", " & Filtre & " FROM " & Table
-            ReDim Preserve Tab_Format(UBound(Tab_Format) + 1)
-            Tab_Format(UBound(Tab_Format)) = New Memo.Info_Memo
-            Tab_Format(UBound(Tab_Format)).Nom_Champ = Filtre
-            Tab_Format(UBound(Tab_Format)).Type_Champ = GetType(System.String)
-            Tab_Format(UBound(Tab_Format)).Long_Champ = 20
-            Tab_Format(UBound(Tab_Format)).blnFiltre = True
+            If UBound(Tab_Format) = 0 OrElse Not Tab_Format(UBound(Tab_Format) - 1).blnFiltre Then
+                ReDim Preserve Tab_Format(UBound(Tab_Format) + 1)
+                Tab_Format(UBound(Tab_Format) - 1) = New Memo.Info_Memo
+                Tab_Format(UBound(Tab_Format) - 1).Nom_Champ = Filtre
+                Tab_Format(UBound(Tab_Format) - 1).Type_Champ = GetType(System.String)
+                Tab_Format(UBound(Tab_Format) - 1).Long_Champ = 20
+                Tab_Format(UBound(Tab_Format) - 1).blnFiltre = True
+            End If
         End If
 
         Rs.Open(cmdSQL, Connection, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockReadOnly)
+        Try
 
         ' The base default of one entry counts as no layout; at least two entries are needed.
         If UBound(Tab_Format) > 0 Then
@@ -108,7 +111,7 @@ Public Class Lit_Memo
                 Return -1
             End If
 
-            Do
+            Do While Not Rs.EOF
 
                 ' Lets the Windows Forms message loop run between records, so UI events can run in
                 ' the middle of a read.
@@ -130,10 +133,9 @@ Public Class Lit_Memo
 
                     If Len(Rs.Fields(Champ).Value.ToString) > 0 Then
                         Do
-                            ' The memo length must be a multiple of Long_Ligne. A shorter last
-                            ' slice makes Substring throw, e.g. 310 characters with 150 fails at
-                            ' offset 300.
-                            Sortie = Rs.Fields(Champ).Value.ToString.Substring(CInt(Positi), Long_Ligne)
+                            ' A shorter last slice is padded with spaces to Long_Ligne, e.g. 310
+                            ' characters with 150 give a last line of 10 characters and 140 spaces.
+                            Sortie = Rs.Fields(Champ).Value.ToString.PadRight(CInt(Positi) + Long_Ligne).Substring(CInt(Positi), Long_Ligne)
                             If DecoupeLigne(Sortie, Posr) = False Then
                                 Return -3
                             End If
@@ -158,7 +160,7 @@ Public Class Lit_Memo
                             ReDim Tablo(UBound(LaSeparation), UBound(Tab_Format))
 
                             'Decouper les colonnes 
-                            For Posr = 0 To CShort(Posr < UBound(LaSeparation))
+                            For Posr = 0 To CShort(UBound(LaSeparation))
                                 If DecoupeLigne(LaSeparation(Posr), Posr) = False Then
                                     Return -1
                                 End If
@@ -173,14 +175,17 @@ Public Class Lit_Memo
                     End If
 
                 End If
-                ' The body runs before the first EOF test, so the query must return at least one
-                ' record.
+                ' The EOF test runs before each pass, so a query with no record adds no row.
                 Rs.MoveNext()
-            Loop While Not Rs.EOF
+            Loop
         Else
             'Pas de colonnes attendues
             Return -1
         End If
+
+        Finally
+            Rs.Close()
+        End Try
 
     End Function
 
@@ -198,12 +203,14 @@ Public Class Lit_Memo
         If ub_A_TESTER > 0 Then
 
             If addFiltre = True Then
-                ReDim Preserve Tab_Format(ub_A_TESTER + 1)
-                Tab_Format(ub_A_TESTER) = New Memo.Info_Memo
-                Tab_Format(ub_A_TESTER).Nom_Champ = Filtre
-                Tab_Format(ub_A_TESTER).Type_Champ = GetType(System.String)
-                Tab_Format(ub_A_TESTER).Long_Champ = 20
-                Tab_Format(ub_A_TESTER).blnFiltre = True
+                If Not Tab_Format(ub_A_TESTER - 1).blnFiltre Then
+                    ReDim Preserve Tab_Format(ub_A_TESTER + 1)
+                    Tab_Format(ub_A_TESTER) = New Memo.Info_Memo
+                    Tab_Format(ub_A_TESTER).Nom_Champ = Filtre
+                    Tab_Format(ub_A_TESTER).Type_Champ = GetType(System.String)
+                    Tab_Format(ub_A_TESTER).Long_Champ = 20
+                    Tab_Format(ub_A_TESTER).blnFiltre = True
+                End If
                 ' Every row then gets valFiltre in the filter column.
                 Filtre_En_Cours = valFiltre
             End If
@@ -249,7 +256,7 @@ Public Class Lit_Memo
                         Dim Tablo(ub_A_TESTER, UBound(Tab_Format))
 
                         'Decouper les colonnes 
-                        For Posr = 0 To CShort(Posr < ub_A_TESTER)
+                        For Posr = 0 To CShort(ub_A_TESTER)
                             If DecoupeLigne(LaSeparation(Posr), Posr) = False Then
                                 Return -1
                             End If
