@@ -271,7 +271,9 @@ Public Class Logs
         ' On failure the grid keeps its previous data source.
         If Me.Load(dt) Then
             pGrid.DataSource = dt
+            Return True
         End If
+        Return False
     End Function
 
     ''' <summary>
@@ -284,7 +286,9 @@ Public Class Logs
         Dim dt As New DataTable
         If Me.Load(dt) Then
             pGrid.DataSource = dt
+            Return True
         End If
+        Return False
     End Function
 
 #End Region
