@@ -358,7 +358,8 @@ Public Class BaseClasse
             Dim clone_Interface As Type = champ_depart.FieldType.GetInterface("ICloneable", True)
             ' A field whose type implements ICloneable receives a clone of its value. When that
             ' value is Nothing, the copy keeps its constructor default. Other fields are assigned
-            ' as they are, so reference types end up shared between original and copy.
+            ' as they are, so reference types other than lists and dictionaries end up shared
+            ' between original and copy.
             If clone_Interface IsNot Nothing Then
                 Dim icln As ICloneable = champ_depart.GetValue(Me)
                 If icln IsNot Nothing Then clone_champs(i).SetValue(copie, icln.Clone())
@@ -374,28 +375,37 @@ Public Class BaseClasse
                 Dim dic_Interface As Type = clone_champs(i).FieldType.GetInterface("IDictionary", True)
                 Dim j As Integer = 0
                 If list_Interface IsNot Nothing Then
-                    Dim v As IList = Activator.CreateInstance(clone_champs(i).FieldType)
+                    Dim v As IList = clone_champs(i).GetValue(copie)
+                    Dim ajout As Boolean = v Is enms
+                    If ajout Then v = Activator.CreateInstance(clone_champs(i).FieldType)
                     For Each enm As Object In enms
                         clone_Interface = enm.GetType.GetInterface("ICloneable", True)
                         If clone_Interface IsNot Nothing Then
                             icln = enm
-                            v.Insert(j, icln.Clone)
+                            If ajout Then v.Insert(j, icln.Clone) Else v(j) = icln.Clone
+                        ElseIf ajout Then
+                            v.Insert(j, enm)
                         End If
                         j += 1
                     Next
+                    clone_champs(i).SetValue(copie, v)
 
                 Else
                     If dic_Interface IsNot Nothing Then
                         Dim k As IDictionary = clone_champs(i).GetValue(copie)
+                        If k Is enms Then k = Activator.CreateInstance(clone_champs(i).FieldType)
                         j = 0
                         For Each enm As DictionaryEntry In enms
                             clone_Interface = enm.Value.GetType.GetInterface("ICloneable", True)
                             If clone_Interface IsNot Nothing Then
                                 icln = enm.Value
                                 k(enm.Key) = icln.Clone
+                            Else
+                                k(enm.Key) = enm.Value
                             End If
                             j += 1
                         Next
+                        clone_champs(i).SetValue(copie, k)
                     End If
                 End If
             End If
