@@ -187,11 +187,11 @@ Public Class Memo_Bloc
                     ' Permet la gestion dans les bloc multiples.
                     m_NbLignesLues += 1
                     Dim smbr As Memo_Struct_Bloc_Repetable
-                    smbr.Ligne = c_temp.Ligne
+                    smbr.Ligne = j
                     smbr.Nb_Saut = 1
-                    ' Add throws if this line already has an entry, which sends Lecture to its
-                    ' Catch and makes it return False. Reset empties the table before a new read.
-                    m_tabSautLigne.Add(c_temp.Ligne, smbr)
+                    ' A line that already has an entry keeps it. Reset empties the table before a
+                    ' new read.
+                    If Not m_tabSautLigne.ContainsKey(j) Then m_tabSautLigne.Add(j, smbr)
                 End If
             Next
 
@@ -613,6 +613,10 @@ Public Class Memo_Bloc
 
             ' Test si la proprite en cours est une methode bien formée ou si elle est dans une table
             ' de fonctions.
+            ' Le délégué en cache n'est réutilisé que s'il est lié à l'objet à tester.
+            If Not m_DelCondArret Is Nothing AndAlso Not m_DelCondArret.Target Is If(p_Struct_Element.Condition_Objet, p_Memo, Me) Then
+                m_DelCondArret = Nothing
+            End If
             If m_DelCondArret Is Nothing Then
                 ' Test sur la validite de la methode
                 If p_Struct_Element.Condition_Objet Then
@@ -679,6 +683,8 @@ Public Class Memo_Bloc
                         End Try
                     End If
                 End If
+            Else
+                result = m_DelCondArret.Invoke()
             End If
 
             ' All comparisons are on strings, so numbers compare by their characters: "10" < "9"
@@ -759,6 +765,7 @@ Public Class Memo_Bloc
             Nb_ligne_lues = get_NombreLigne_Saut_Precedent(p_Key_Element.Ligne)
             ' The child gets the text from the current line to the end, and its own cursor starts
             ' at 0. Only its Nombre_Lignes_Lues tells this block how far it went.
+            temp.Reset()
             temp.m_Chaine = get_Chaine_Restant(m_Chaine, Nb_ligne_lues, True, False)
 
             temp.Numero_Version = Numero_Version
@@ -838,7 +845,7 @@ Public Class Memo_Bloc
                 'on passe la valeur de l'index de traitement en plus de l'objet
                 Dim paramIndexedLect As Object
                 paramIndexedLect = New Object
-                paramIndexedLect = New Object() {jDx.ToString, temp}
+                paramIndexedLect = New Object() {jDx.ToString, CType(temp2.MemberwiseClone, Memo_Bloc)}
 
                 'la première fois on crée le délégué
                 If C Is Nothing Then
@@ -877,7 +884,7 @@ Public Class Memo_Bloc
                     Chaine_Locale = get_Chaine_Restant(m_Chaine, nbl_lues, True, False)
                 Else
                     'dernier tour
-                    If nbl_lues > 1 Then
+                    If nbl_lues > 0 Then
                         Dim str As Memo_Struct_Bloc_Repetable
                         str.Ligne = p_Struct_Element.Ligne
                         str.Nb_Saut = nbl_lues
@@ -1054,8 +1061,8 @@ Public Class Memo_Bloc
             ' Appel des procedures d'affectation
             If p_Struct_Element.Type_Champ = Type_Champ_Memo.Longueur_Fixe Then
 
-                ' Fixed-length fields are cut by position, ignoring separators. The line must be
-                ' longer than the offset plus Longueur. When it is not, nothing is assigned and
+                ' Fixed-length fields are cut by position, ignoring separators. The line must reach
+                ' at least the offset plus Longueur. When it does not, nothing is assigned and
                 ' the function still returns True.
                 Dim i_Str_key_Idx As New Memo_Key_Index
                 i_Idx_Str = 0
@@ -1077,7 +1084,7 @@ Public Class Memo_Bloc
                 Next
 
                 ' 24/03/2008 Test remplacé parce que erroné sur la longueur
-                If chaine_Travail.Length > i_Idx_Str + p_Struct_Element.Longueur Then
+                If chaine_Travail.Length >= i_Idx_Str + p_Struct_Element.Longueur Then
 
                     If i_Idx_Str < 0 Then i_Idx_Str = i_Idx_Str
                     ' Récupère la chaine de caractère correspondant à la longueur fixe
@@ -1111,7 +1118,7 @@ Public Class Memo_Bloc
                             deleguale.Invoke(CStr(o(0)))
                         Else
                             ' Affecte directement le champ
-                            m_Type.InvokeMember(p_Struct_Element.Nom_Champ, BindingFlags.NonPublic Or BindingFlags.SetField, Nothing, Me, CType(o, Object()))
+                            m_Type.InvokeMember(p_Struct_Element.Nom_Champ, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.SetField, Nothing, Me, CType(o, Object()))
                         End If
                     End If
                 End If
@@ -1169,7 +1176,7 @@ Public Class Memo_Bloc
                             deleguale.Invoke(CStr(o(0)))
                         Else
                             ' Affecte directement le champ
-                            m_Type.InvokeMember(p_Struct_Element.Nom_Champ, BindingFlags.NonPublic Or BindingFlags.SetField, Nothing, Me, CType(o, Object()))
+                            m_Type.InvokeMember(p_Struct_Element.Nom_Champ, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.SetField, Nothing, Me, CType(o, Object()))
                         End If
                     End If
                 Else
