@@ -40,8 +40,10 @@ Public Class Memo_Devis_Couple_Machine
 #Region "Methodes"
    'Methodes generales
    Public Overrides Sub Reset()
-      ' Only the base reset runs.
+      ' The base reset runs, then both machine fields are cleared.
       MyBase.Reset()
+      Me.m_Machine_1 = Nothing
+      Me.m_Machine_2 = Nothing
    End Sub
    Public Sub Set_Compo_Couple(ByVal value As String)
       Integer.TryParse(value, Me.m_Composante_Couple)
