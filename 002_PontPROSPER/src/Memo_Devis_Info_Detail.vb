@@ -627,7 +627,7 @@ Private m_Largeur_Dos_Finit As Double
     End Sub
 
     Public Sub SetFinitionCarnet1(ByVal value As String, ByVal i As Integer)
-        m_Finitions_Carnets_1(i - 1) = value.Replace("""", "")
+        m_Finitions_Carnets_1(i) = value.Replace("""", "")
     End Sub
 
     Public Sub SetFinitionCarnet2(ByVal value As String, ByVal i As Integer)
@@ -706,6 +706,7 @@ Private m_Largeur_Dos_Finit As Double
         Me.m_Poids_Exemplaire = 0.0
         Me.m_Qte = 0
         Me.m_Qte_Cal_Faco = 0
+        Me.m_Qte_Faco = 0
         Me.m_Qte_Sup_1 = 0.0
         Me.m_Qte_Sup_2 = 0.0
         Me.m_Qte_Sup_3 = 0.0
