@@ -1230,16 +1230,15 @@ Public Class Memo_Devis_Solution_Int
         Integer.TryParse(value, m_Nb_Numeroteurs)
     End Sub
     Public Sub SetPerforateur(ByVal value As String)
-        ' Unlike the numeric setters around it, this one converts the ParseString result with
-        ' CInt. CInt throws when the text is not numeric instead of storing 0, and it rounds half
-        ' to even, so "2.5" gives 2.
-        m_Perforateur = CInt(ParseString(value))
+        ' Like the numeric setters around it, this one parses the ParseString result with
+        ' Integer.TryParse and stores 0 when the text is not a whole number.
+        Integer.TryParse(ParseString(value), m_Perforateur)
     End Sub
     Public Sub SetFormatPoseX(ByVal value As String)
-        Integer.TryParse(value, m_Format_Pose_X)
+        Double.TryParse(value, m_Format_Pose_X)
     End Sub
     Public Sub SetFormatPoseY(ByVal value As String)
-        Integer.TryParse(value, m_Format_Pose_Y)
+        Double.TryParse(value, m_Format_Pose_Y)
     End Sub
     Public Sub SetFormatPapierX(ByVal value As String)
         Double.TryParse(value, m_Format_Papier_X)
