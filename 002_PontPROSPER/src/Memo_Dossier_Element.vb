@@ -146,7 +146,7 @@ Public Class Memo_Dossier_Element
     <Attribut_Propriete_Associee("SetFabTypoPerofration"), Attribut_Index(1, 82)> Private m_FabTypoPerofration As String
     <Attribut_Propriete_Associee("SetFabTypoDecoupe"), Attribut_Index(1, 83)> Private m_FabTypoDecoupe As String
     <Attribut_Propriete_Associee("SetFabTypoRainage"), Attribut_Index(1, 84)> Private m_FabTypoRainage As String
-    <Attribut_Propriete_Associee("SeFabTypoNumerotation"), Attribut_Index(1, 85)> Private m_FabTypoNumerotation As String
+    <Attribut_Propriete_Associee("SetFabTypoNumerotation"), Attribut_Index(1, 85)> Private m_FabTypoNumerotation As String
     <Attribut_Propriete_Associee("SetFabTypoSection"), Attribut_Index(1, 86)> Private m_FabTypoSection As String
     <Attribut_Propriete_Associee("SetFabTypoCommande"), Attribut_Index(1, 87)> Private m_FabTypoCommande As String
     <Attribut_Propriete_Associee("SetFabTypoQuantite"), Attribut_Index(1, 88)> Private m_FabTypoQuantite As String
