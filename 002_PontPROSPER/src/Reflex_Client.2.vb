@@ -178,14 +178,20 @@ Partial Public Class Reflex_Client
                         bolSuppFac = True
                         lgRow = lgRow + 1
                     Else
-                        trouve = False
+                        trouve = DsReflex._crmk_facture.Select("id_env = '1' AND num_facture = '" & CStr(cle(1)).Replace("'", "''") & "' AND lig_facture > " & lgRow.ToString).Length > 0
+                        lgRow = lgRow + 1
                     End If
                 End While
             Next
             ' Deletions are saved now, on their own, before any replacement line is built, so the
             ' Update at the end only carries inserts. This is guarded by bolSuppFac because
             ' GetChanges returns Nothing when nothing was deleted.
-            If bolSuppFac Then Dacrmk_facture.Update(DsReflex.GetChanges(DataRowState.Deleted))
+            If bolSuppFac Then
+                If Not Dacrmk_facture.Update(DsReflex.GetChanges(DataRowState.Deleted)) Then
+                    RaiseEvent Log(Me, New Reflex_Event("Erreur lors de la suppression des factures dans reflex : Detail(" & DirectCast(Dacrmk_facture, claDataAdapter).ErrorMsg & ")"))
+                    Throw New Exception("Erreur lors de la suppression des factures : Detail(" & DirectCast(Dacrmk_facture, claDataAdapter).ErrorMsg & ")")
+                End If
+            End If
             ' Marks the deletions as done so they are not sent again with the final Update.
             DsReflex._crmk_facture.AcceptChanges()
 
@@ -281,6 +287,10 @@ Partial Public Class Reflex_Client
                             y += 1
                         End Try
                     Loop While blnSuccess = True And y < 2
+                    If y = 2 Then
+                        RaiseEvent Log(Me, New Reflex_Event("Erreur lors de la lecture du devis : " & FactMemo.Numero_Devis))
+                        Throw New Exception("Erreur lors de la lecture du devis : " & FactMemo.Numero_Devis)
+                    End If
 
 
                     'Requete Dossier
@@ -346,7 +356,7 @@ Partial Public Class Reflex_Client
 
                         ' The block code is the first five characters of the trimmed number:
                         ' "F000123" gives "F0001".
-                        If rowFacture.NUMERO_DE_FACTURE.Length > 5 Then
+                        If Trim(rowFacture.NUMERO_DE_FACTURE).Length > 5 Then
                             rowFactureRempl.num_bloc_data = Trim(rowFacture.NUMERO_DE_FACTURE).Substring(0, 5)
                         Else
                             rowFactureRempl.num_bloc_data = Trim(rowFacture.NUMERO_DE_FACTURE)
@@ -531,10 +541,10 @@ Partial Public Class Reflex_Client
                                 ' invoice with amount 200 and rate 10, rist is 20 and net is 180.
                                 rowFactureRempl.mtt_fac_rist_dev = CDec(lgSigne * (rowLigneFacture.TAUX_REMISE * Montantd.Montant) / 100)
 
-                                rowFactureRempl.mtt_fac_net_dev = CDec(lgSigne * (Montantd.Montant - rowFactureRempl.mtt_fac_rist_dev))
+                                rowFactureRempl.mtt_fac_net_dev = CDec(lgSigne * Montantd.Montant - rowFactureRempl.mtt_fac_rist_dev)
                                 rowFactureRempl.mtt_fac_brut = CDec(Montantd.Montant)
                                 rowFactureRempl.mtt_fac_rist = CDec(lgSigne * (rowLigneFacture.TAUX_REMISE * Montantd.Montant) / 100)
-                                rowFactureRempl.mtt_fac_net = CDec(lgSigne * (Montantd.Montant - rowFactureRempl.mtt_fac_rist_dev))
+                                rowFactureRempl.mtt_fac_net = CDec(lgSigne * Montantd.Montant - rowFactureRempl.mtt_fac_rist_dev)
                             Else
                                 RaiseEvent Log(Me, New Reflex_Event("Quantités (Else): " & iQte.ToString & " - " & FactMemo.Quantite.ToString))
                                 rowFactureRempl.mtt_fac_brut_dev = CDec(0)
@@ -675,7 +685,7 @@ Partial Public Class Reflex_Client
                         rowFactureRempl.num_facture = Trim(rowFacture.NUMERO_DE_FACTURE)
                         rowFactureRempl.lig_facture = CShort(curs_rowEnreg)
 
-                        If rowFacture.NUMERO_DE_FACTURE.Length > 5 Then
+                        If Trim(rowFacture.NUMERO_DE_FACTURE).Length > 5 Then
                             rowFactureRempl.num_bloc_data = Trim(rowFacture.NUMERO_DE_FACTURE).Substring(0, 5)
                         Else
                             rowFactureRempl.num_bloc_data = Trim(rowFacture.NUMERO_DE_FACTURE)
@@ -836,8 +846,8 @@ Partial Public Class Reflex_Client
                                 rowFactureRempl.mtt_fac_brut = CDec(lgSigne * FactMemo.Total_HT)
                                 ' Example for an invoice with Total_HT 200 and TAUX_REMISE 10:
                                 ' brut 200, net 180, rist_dev 20.
-                                rowFactureRempl.mtt_fac_net = CDec(lgSigne * FactMemo.Total_HT - rowLigneFacture.TAUX_REMISE * FactMemo.Total_HT / 100)
-                                rowFactureRempl.mtt_fac_rist_dev = CDec(rowLigneFacture.TAUX_REMISE * FactMemo.Total_HT / 100)
+                                rowFactureRempl.mtt_fac_net = CDec(lgSigne * (FactMemo.Total_HT - rowLigneFacture.TAUX_REMISE * FactMemo.Total_HT / 100))
+                                rowFactureRempl.mtt_fac_rist_dev = CDec(lgSigne * rowLigneFacture.TAUX_REMISE * FactMemo.Total_HT / 100)
                             End If
                         Else
                             If FactMemo.IsTotal_HTNull Then
