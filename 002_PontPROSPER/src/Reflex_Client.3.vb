@@ -230,7 +230,11 @@ Partial Public Class Reflex_Client
             DsReflex.crmk_famille.Rows.Add(OLigneReflex)
             RaiseEvent Incremente_Compteur(Me, New Reflex_Event(1))
 
-            daConnexion.Update(DsReflex)
+            If Not daConnexion.Update(DsReflex) Then
+                Throw New Exception("Impossible de valider les modifications dans la table crmk_famille")
+            End If
+
+            Return True
 
         Catch ex As Exception
             m_Message = ex.Message
@@ -479,6 +483,8 @@ Partial Public Class Reflex_Client
 
             daConnexion.Update(DsReflex)
 
+            Return True
+
         Catch ex As Exception
             m_Message = ex.Message
             m_Stack = ex.StackTrace
@@ -547,6 +553,8 @@ Partial Public Class Reflex_Client
             Next
 
             daConnexion.Update(DsReflex)
+
+            Return True
 
         Catch ex As Exception
             m_Message = ex.Message
