@@ -313,6 +313,7 @@ Partial Public Class Reflex_Client
         Dim Ordre As Integer
         Dim dr_ref As dscrmk_echeance.crmk_echeanceRow
         Dim oldname As String
+        Dim libellesAjoutes As New System.Collections.Generic.List(Of String)
         Dim dr_perso As dsModeReglements.CODEREGLRow
 
         RaiseEvent Affiche_Traitement(Me, New Reflex_Event("Transfert des échéances..."))
@@ -368,11 +369,12 @@ Partial Public Class Reflex_Client
                     End If
                 End If
 
-                ' Only a label equal to the one just before it is skipped. The sort does not
+                ' A label already added earlier in this loop is skipped. The sort does not
                 ' include REPORT_FIN_DE_MOIS, so labels such as "30 JOURS" and "30 JOURS FIN MOIS"
-                ' can alternate and be added more than once. A row that is not added is simply
+                ' can alternate, but each is added only once. A row that is not added is simply
                 ' discarded.
-                If dr_ref.lib_echeance <> oldname Then
+                If Not libellesAjoutes.Contains(dr_ref.lib_echeance) Then
+                    libellesAjoutes.Add(dr_ref.lib_echeance)
                     oldname = dr_ref.lib_echeance
                     ds_ref.crmk_echeance.Rows.Add(dr_ref)
                 End If
