@@ -54,9 +54,9 @@ Partial Public Class Reflex_Client
             dtaData.Fill(dstReflex)
 
             RaiseEvent Raz_Compteur(Me, New Reflex_Event(0))
-            ' The maximum counts every staff row plus one for the default row, so 40 staff rows
-            ' give 41. Only the rows passing the FABRICANT filter advance the counter.
-            RaiseEvent Set_Max_Compteur(Me, New Reflex_Event(dstVolumax.PERSO.Rows.Count + 1))
+            ' The maximum counts only the staff rows passing the FABRICANT filter, which are the
+            ' rows that advance the counter.
+            RaiseEvent Set_Max_Compteur(Me, New Reflex_Event(dstVolumax.PERSO.Select("FABRICANT = 'O'").Length))
 
             RaiseEvent Log(Me, New Reflex_Event("Nombre de fabricants à tranférer : " & dstVolumax.PERSO.Rows.Count.ToString))
 
