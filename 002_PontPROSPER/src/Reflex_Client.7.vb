@@ -147,7 +147,9 @@ Partial Public Class Reflex_Client
                     ' Writes the previous block's cleared A_TRANSFERER flags back to DEVISOPT
                     ' before Clear throws those rows away. On the first pass there are no rows, so
                     ' nothing is sent.
-                    Sql_ClientDataAdapter.Update(DS_Devis)
+                    If Not Sql_ClientDataAdapter.Update(DS_Devis) Then
+                        Throw New Exception("Erreur lors de la mise à jour dans prosper : Detail (" & Sql_ClientDataAdapter.ErrorMsg & ")")
+                    End If
                     DS_Devis.DEVISOPT.Clear()
                     ' The block code comes from the grouping query above and is matched as a
                     ' prefix of the trimmed quote number. Quotes are doubled so a block containing
@@ -168,10 +170,10 @@ Partial Public Class Reflex_Client
                     Sql_ClientDataAdapter.Fill(DS_Devis)
                     RaiseEvent Affiche_Traitement(Me, New Reflex_Event("Transfert des devis : Traitement..."))
 
-                    ' A block that returns no rows ends the whole block loop, so any blocks after
-                    ' it are not processed.
+                    ' A block that returns no rows is skipped, and the blocks after it are still
+                    ' processed.
                     If DS_Devis.DEVISOPT.Rows.Count = 0 Then
-                        Exit For
+                        Continue For
                     End If
 
                     For Each c_devisOpt As dsDevis.DEVISOPTRow In DS_Devis.DEVISOPT.Rows
@@ -565,6 +567,7 @@ Partial Public Class Reflex_Client
                 Cnx_Client = Nothing
                 RaiseEvent Log(Me, New Reflex_Event("Fin du transfère des devis"))
             End Try
+            Return True
         End If
     End Function
 
