@@ -473,10 +473,8 @@ Partial Public Class Reflex_Client
                     End If
                 End If
                 cde_reflex_client.qte_retournee = 0
-                cde_reflex_client.qte_reste_a_fac = 0
                 cde_reflex_client.mtt_fac_net = 0
                 cde_reflex_client.mtt_fac_rist = 0
-                cde_reflex_client.mtt_liv_brut = 0
                 cde_reflex_client.mtt_liv_net = 0
                 cde_reflex_client.mtt_liv_rist = 0
 
@@ -925,6 +923,7 @@ Partial Public Class Reflex_Client
             If Not adp_modif_prosper.Update(dsProsper) Then
                 Throw New System.Exception("Erreur lors de l'enregistrement dans la table Prosper Dossiers : Detail (" & adp_modif_prosper.ErrorMsg & ")")
             End If
+            MAJ_Commandes = True
 
         Catch exp As System.Exception
             m_Message = exp.Message
