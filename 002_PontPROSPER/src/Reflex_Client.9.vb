@@ -484,6 +484,8 @@ Public Class Settings
         Else
 
             ' The server is not set here; Load reads it from the registry.
+            m_Serveur_Reflex = "localhost"
+            m_Base_Reflex = "Reflex_Client4"
             m_User_Prosper = "PROSPER"
             m_Pwd_Prosper = "<mot_de_passe_prosper>"
             m_User_Reflex = "Reflexclient"
