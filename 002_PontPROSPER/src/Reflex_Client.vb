@@ -199,6 +199,7 @@ Partial Public Class Reflex_Client
             End If
 
             RaiseEvent Log(Me, New Reflex_Event("Vidage de la table : " & sTable))
+            Return True
         Catch ex As Exception
             m_Message = ex.Message
             m_Stack = ex.StackTrace
