@@ -117,7 +117,7 @@ Partial Public Class Reflex_Client
             Ada = CnxRef.NewGenericDataAdapter(ds_ref.crmk_suivi_affaire) : Ada.Fill(ds_ref)
 
             RaiseEvent Raz_Compteur(Me, New Reflex_Event(0))
-            RaiseEvent Set_Max_Compteur(Me, New Reflex_Event(ds_Perso.PERSO.Rows.Count + 1))
+            RaiseEvent Set_Max_Compteur(Me, New Reflex_Event(ds_Perso.PERSO.Select("FABRICANT = 'N'").Length))
             RaiseEvent Log(Me, New Reflex_Event("Nombre de suivi d'affaire à tranferer : " & ds_Perso.PERSO.Rows.Count.ToString))
 
             dr_ref = ds_ref.crmk_suivi_affaire.Newcrmk_suivi_affaireRow
@@ -128,8 +128,8 @@ Partial Public Class Reflex_Client
 
             ds_ref.crmk_suivi_affaire.Rows.Add(dr_ref)
 
-            ' Only staff with FABRICANT = 'N' are copied, but the counter maximum above counts
-            ' every PERSO row. Codes here are trimmed but not shortened.
+            ' Only staff with FABRICANT = 'N' are copied, the rows the counter maximum above
+            ' counts. Codes here are trimmed but not shortened.
             For Each dr_perso In ds_Perso.PERSO.Select("FABRICANT = 'N'")
                 Application.DoEvents()
                 dr_ref = ds_ref.crmk_suivi_affaire.Newcrmk_suivi_affaireRow

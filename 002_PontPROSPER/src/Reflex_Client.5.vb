@@ -167,9 +167,9 @@ Partial Public Class Reflex_Client
             dtaData.Fill(dstReflex)
 
             RaiseEvent Raz_Compteur(Me, New Reflex_Event(0))
-            ' The maximum is every staff row plus the default row, while only rows passing the
-            ' DEVISEUR filter advance the counter.
-            RaiseEvent Set_Max_Compteur(Me, New Reflex_Event(dstVolumax.PERSO.Rows.Count + 1))
+            ' The maximum counts only the staff rows passing the DEVISEUR filter, which are the
+            ' rows that advance the counter.
+            RaiseEvent Set_Max_Compteur(Me, New Reflex_Event(dstVolumax.PERSO.Select("DEVISEUR = 'O'").Length))
 
             RaiseEvent Log(Me, New Reflex_Event("Nombre de deviseurs à tranférer : " & dstVolumax.PERSO.Rows.Count.ToString))
 
