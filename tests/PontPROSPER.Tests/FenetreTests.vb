@@ -231,17 +231,25 @@ Public Class FenetreTests
         m_Reponses.Enqueue(DialogResult.Yes)
         f.cmdEfface.PerformClick()
         Dim objets As New List(Of String)
+        Dim erreur As Exception = Nothing
         m_Dialogue = Sub(d As Form)
                          Dim journal As FrmLog = DirectCast(d, FrmLog)
                          journal.btnAffiche.PerformClick()
                          For Each ligne As DataGridViewRow In journal.dtgJournal.Rows
                              objets.Add(CStr(ligne.Cells("Objet").Value))
                          Next
+                         ' la fenêtre rétrécie sous la largeur des quatre premières colonnes
+                         Try
+                             journal.Width = 300
+                         Catch ex As Exception
+                             erreur = ex
+                         End Try
                          journal.Close()
                      End Sub
         f.btnJournal.PerformClick()
         Assert.Contains("Début de suppression des données", objets)
         Assert.Contains("Fin de suppression des données", objets)
+        Assert.Null(erreur)
     End Sub
 
     <Fact()> _
