@@ -120,7 +120,7 @@ Public Class CalrevoDataTests
     End Sub
 
     ''' <summary>
-    ''' C10 : une étape échoue dans la transaction, qui est annulée ; ce qu'elle avait écrit disparaît.
+    ''' Une étape échoue dans la transaction, qui est annulée ; ce qu'elle avait écrit disparaît.
     ''' </summary>
     <Fact()> _
     Public Sub EtapeEnEchec_TransactionAnnulee()

@@ -5,7 +5,7 @@ Imports Calrevo.Data
 Imports PontPROSPER
 
 ''' <summary>
-''' W1 à W5 : la fenêtre frmPatch et ses dialogues, menés comme par l'utilisateur (sous Xvfb), sur deux
+''' La fenêtre frmPatch et ses dialogues, menés comme par l'utilisateur (sous Xvfb), sur deux
 ''' catalogues neufs du remplaçant de SQL Server que nomment les réglages (registre de Mono). Un
 ''' minuteur répond aux boîtes de message, dont il note le texte, et passe les autres fenêtres
 ''' modales à m_Dialogue.
@@ -99,7 +99,7 @@ Public Class FenetreTests
     End Sub
 
     <Fact()> _
-    Public Sub W1_Ouverture_ConnecteLesBasesEtAfficheLesOptions()
+    Public Sub Ouverture_ConnecteLesBasesEtAfficheLesOptions()
         Dim f As frmPatch = Ouvrir(True)
         Assert.Empty(m_Messages)
         Assert.Equal("Synchronisation de la base : " & m_Prosper.DataBaseName & " vers la base reflex client : " & m_Reflex.DataBaseName, f.lblDetailSynchro.Text)
@@ -113,7 +113,7 @@ Public Class FenetreTests
     End Sub
 
     <Fact()> _
-    Public Sub W2_Configuration_AttacheSauvegardeTransfereEffaceDetache()
+    Public Sub Configuration_AttacheSauvegardeTransfereEffaceDetache()
         Dim f As frmPatch = Ouvrir(False)
         f.ongGeneral.SelectedTab = f.tabConfig
         Assert.Equal("Attacher", f.cmdEnrOptions.Text)
@@ -174,7 +174,7 @@ Public Class FenetreTests
     End Sub
 
     <Fact()> _
-    Public Sub W3_Utilisation_SynchroniseAbandonneEfface()
+    Public Sub Utilisation_SynchroniseAbandonneEfface()
         Dim f As frmPatch = Ouvrir(True)
         Executer(m_Prosper, "UPDATE DEVISOPT SET A_TRANSFERER = 0 WHERE NUMERO_DE_DEVIS = 'D001'")
         ' Mettre à jour, confirmé : les devis nouveaux ou modifiés et les sociétés ; douze sociétés donnent l'estimation
@@ -206,7 +206,7 @@ Public Class FenetreTests
     End Sub
 
     <Fact()> _
-    Public Sub W3_ConnexionEchouee_LaFenetreResteUtilisable()
+    Public Sub ConnexionEchouee_LaFenetreResteUtilisable()
         Dim f As frmPatch = Ouvrir(True)
         ' la base Reflex sur un port où rien ne répond
         Executer(m_Prosper, "UPDATE PARAMDIVERS SET VALEUR = @p0 WHERE CHAPITRE = 'CUBE' AND CLE = 'ERP_HOST'", "127.0.0.1,1")
@@ -226,7 +226,7 @@ Public Class FenetreTests
     End Sub
 
     <Fact()> _
-    Public Sub W4_Journal_AfficheLeJournalDuJour()
+    Public Sub Journal_AfficheLeJournalDuJour()
         Dim f As frmPatch = Ouvrir(True)
         m_Reponses.Enqueue(DialogResult.Yes)
         f.cmdEfface.PerformClick()
@@ -253,7 +253,7 @@ Public Class FenetreTests
     End Sub
 
     <Fact()> _
-    Public Sub W5_APropos_InformationsEtParametrage()
+    Public Sub APropos_InformationsEtParametrage()
         Dim f As frmPatch = Ouvrir(True)
         File.WriteAllText(Path.Combine(m_Dossier, "Parametrage.txt"), "Serveur Reflex : ERP_HOST")
         Dim vu As New List(Of String)

@@ -4,7 +4,7 @@ Imports Calrevo.Data
 
 ''' <summary>
 ''' Les schémas des deux bases (002_PontPROSPER/sql), chacun passé lot par lot au remplaçant de SQL
-''' Server dans un catalogue neuf, puis une part de C4 : Reflex_Client écrit la catégorie « non
+''' Server dans un catalogue neuf, puis une part de la copie des paramètres (-par) : Reflex_Client écrit la catégorie « non
 ''' renseigné » et copie les critères clients de PROSPER (CGRCLI) dans crmk_stat_1.
 ''' </summary>
 <Collection("Reglages")> _

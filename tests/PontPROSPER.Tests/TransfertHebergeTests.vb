@@ -4,7 +4,7 @@ Imports Reflex
 Imports Reflex.Data
 
 ''' <summary>
-''' H1 : Frm_edtTransfert dans l'hôte remplaçant (stubs/Reflex), sur deux catalogues neufs du
+''' Frm_edtTransfert dans l'hôte remplaçant (stubs/Reflex), sur deux catalogues neufs du
 ''' remplaçant de SQL Server : la validation lance le transfert, complet ou léger (DO_TRANSF_PROS),
 ''' et le traitement s'arrête tant que la durée n'est pas définie.
 ''' </summary>

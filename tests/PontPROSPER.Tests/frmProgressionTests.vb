@@ -1,7 +1,7 @@
 Imports CalreVo.Kernel
 
 ''' <summary>
-''' L1 : règles d'affichage de la fenêtre de progression, sur la vraie fenêtre (sous Xvfb).
+''' Règles d'affichage de la fenêtre de progression, sur la vraie fenêtre (sous Xvfb).
 ''' </summary>
 Public Class frmProgressionTests
 
