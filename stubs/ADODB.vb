@@ -1,5 +1,5 @@
 ' Stand-in for ADODB (Microsoft ActiveX Data Objects, a COM library that can't be had here).
-' Only what Divers.vb, Lecture_D_tail_Dossier.vb, Lit_Memo.vb and frmPatch.vb call. The SQL runs
+' Only what Divers.vb, Lecture_Détail_Dossier.vb, Lit_Memo.vb and frmPatch.vb call. The SQL runs
 ' through System.Data.SqlClient; a Recordset reads all its rows when it opens (a static cursor).
 Imports System.Data.Common
 Imports System.Data.SqlClient

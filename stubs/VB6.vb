@@ -1,5 +1,5 @@
 ' Stand-in for Microsoft.VisualBasic.Compatibility.VB6 (the VB6 compatibility library, not to be
-' had here): Format and CopyArray as Main.vb, Divers.vb and Lecture_D_tail_Dossier.vb call them,
+' had here): Format and CopyArray as Main.vb, Divers.vb and Lecture_Détail_Dossier.vb call them,
 ' handing on to Microsoft.VisualBasic.
 
 Namespace Microsoft.VisualBasic.Compatibility.VB6
