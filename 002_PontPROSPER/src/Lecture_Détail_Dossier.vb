@@ -223,9 +223,9 @@ TraiteErreur:
             .CursorLocation = ADODB.CursorLocationEnum.adUseClient
             .ConnectionTimeout = 10
             .CommandTimeout = 120
-            .Properties("DATA SOURCE").Value = CType(frmPatch.Connection_Prosper, Calrevo.Data.claDataConnection).ServerName
-            .Properties("INITIAL CATALOG").Value = CType(frmPatch.Connection_Prosper, Calrevo.Data.claDataConnection).DataBaseName
-            .Open("", CType(frmPatch.Connection_Prosper, Calrevo.Data.claDataConnection).UserId, CType(frmPatch.Connection_Prosper, Calrevo.Data.claDataConnection).UserPassword)
+            .Properties("DATA SOURCE").Value = frmPatch.Connection_Prosper.ServerName
+            .Properties("INITIAL CATALOG").Value = frmPatch.Connection_Prosper.DataBaseName
+            .Open("", frmPatch.Connection_Prosper.UserId, frmPatch.Connection_Prosper.UserPassword)
         End With
 
         Try

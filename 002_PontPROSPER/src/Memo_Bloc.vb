@@ -564,7 +564,7 @@ Public Class Memo_Bloc
             strTemp.Type_Champ = Type_Champ_Memo.Multi_Ligne
             ' The member is looked up as Multi_Ligne. When it is a method, it is called with an
             ' empty string and cached in m_tabS under this element's key.
-            propV = get_ObjetMembre(CType(strTemp, Memo_Struct_Index), p_Key_Element)
+            propV = get_ObjetMembre(strTemp, p_Key_Element)
 
             If Not propV Is Nothing Then
 
@@ -746,7 +746,7 @@ Public Class Memo_Bloc
         Dim resultat As Object
         Dim p As Object
 
-        p = get_ObjetMembre(CType(p_Struct_Element, Memo_Struct_Index), p_Key_Element)
+        p = get_ObjetMembre(p_Struct_Element, p_Key_Element)
 
         ' Convert.ChangeType calls this class's IConvertible.ToType, which returns Me. A Standard
         ' block declared with an instance is therefore filled in place. Otherwise a new instance
@@ -844,7 +844,6 @@ Public Class Memo_Bloc
 
                 'on passe la valeur de l'index de traitement en plus de l'objet
                 Dim paramIndexedLect As Object
-                paramIndexedLect = New Object
                 paramIndexedLect = New Object() {jDx.ToString, CType(temp2.MemberwiseClone, Memo_Bloc)}
 
                 'la première fois on crée le délégué

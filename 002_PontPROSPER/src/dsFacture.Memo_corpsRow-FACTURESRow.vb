@@ -15,7 +15,7 @@ Partial Public Class dsFacture
                 m_Lit_Memo_Corps = New Lit_Facture_Corps
                 m_Lit_Memo_Corps.Lecture_Direct(Me.CORPS, True, Me.NUMERO_DE_FACTURE)
                 Dim drW As DataRow
-                For Each drW In CType(m_Lit_Memo_Corps.datSortie, Data.DataTable).Rows
+                For Each drW In m_Lit_Memo_Corps.datSortie.Rows
                     ' ImportRow copies each read row into the child table; it is returned below
                     ' only if its key matches this invoice through FACTURES_Corps.
                     Me.Table.ChildRelations("FACTURES_Corps").ChildTable.ImportRow(drW)
@@ -35,7 +35,7 @@ Partial Public Class dsFacture
                 ' Same read-once pattern as GetMemo_corps.
                 m_Lit_Memo_Qte_Devis.Lecture_Direct(Me.QUANTITES_PAR_DEVIS, True, Me.NUMERO_DE_FACTURE)
                 Dim drW As DataRow
-                For Each drW In CType(m_Lit_Memo_Qte_Devis.datSortie, Data.DataTable).Rows
+                For Each drW In m_Lit_Memo_Qte_Devis.datSortie.Rows
                     Me.Table.ChildRelations("FACTURES_Qte_Devis").ChildTable.ImportRow(drW)
                 Next
                 m_Memo_Qte_Devis_Lu = True
