@@ -15,7 +15,7 @@ Public Module Banc
         Return "127.0.0.1," & port
     End Function
 
-    ''' <summary>Un catalogue neuf, chargé lot par lot du script de 002_PontPROSPER/sql.</summary>
+    ''' <summary>Un catalogue neuf, chargé lot par lot du script de PontPROSPER/sql.</summary>
     Public Function Base(ByVal script As String) As claSQLConnection
         Dim cnx As New claSQLConnection
         cnx.DataSourceName = Serveur()
@@ -23,7 +23,7 @@ Public Module Banc
         cnx.UserId = "tests"
         cnx.UserPassword = "tests"
         Assert.True(cnx.Open())
-        Dim chemin As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "002_PontPROSPER", "sql", script)
+        Dim chemin As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "PontPROSPER", "sql", script)
         For Each lot As String In Regex.Split(File.ReadAllText(chemin), "^GO\s*$", RegexOptions.Multiline)
             If lot.Trim <> "" Then Call New SqlCommand(lot, cnx.SQLConnection).ExecuteNonQuery()
         Next

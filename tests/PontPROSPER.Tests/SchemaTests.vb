@@ -3,7 +3,7 @@ Imports System.IO
 Imports Calrevo.Data
 
 ''' <summary>
-''' Les schémas des deux bases (002_PontPROSPER/sql), chacun passé lot par lot au remplaçant de SQL
+''' Les schémas des deux bases (PontPROSPER/sql), chacun passé lot par lot au remplaçant de SQL
 ''' Server dans un catalogue neuf, puis une part de la copie des paramètres (-par) : Reflex_Client écrit la catégorie « non
 ''' renseigné » et copie les critères clients de PROSPER (CGRCLI) dans crmk_stat_1.
 ''' </summary>
