@@ -52,7 +52,7 @@ Partial Public Class Reflex_Client
 
         'Lecture du memo DEVIS 
         Dim myDetail As Memo_Devis_Detail
-        Dim sNumDevis As String, sNumDevisTmp As String
+        Dim sNumDevis As String, sCodeClientPrec As String
 
         Dim ChampCodeClient As Boolean
 
@@ -197,7 +197,7 @@ Partial Public Class Reflex_Client
 
             ' Lecture du memo DEVIS 
             myDetail = Nothing 'initialiser la procedure de lecture au memo du devis
-            sNumDevis = "" : sNumDevisTmp = ""
+            sNumDevis = "" : sCodeClientPrec = ""
             ChampCodeClient = True
             rowCodeRegl = Nothing
 
@@ -213,7 +213,7 @@ Partial Public Class Reflex_Client
                 curs_rowEnreg = 0
                 blnOK = False
                 blnClient = False
-                If sNumDevisTmp <> rowFacture.CODE_CLIENT Then ChampCodeClient = True Else ChampCodeClient = False
+                If sCodeClientPrec <> rowFacture.CODE_CLIENT Then ChampCodeClient = True Else ChampCodeClient = False
                 If ChampCodeClient = True Then
                     rowClient = rowFacture.CLIENTSRow
                     If rowClient IsNot Nothing Then
@@ -225,7 +225,7 @@ Partial Public Class Reflex_Client
 
                 RaiseEvent Log(Me, New Reflex_Event("Transfert de la Facture : " & rowFacture.NUMERO_DE_FACTURE))
 
-                Dim sNumCommande As String = "", sNumDossier As String = ""
+                Dim sNumCommande As String = "", sNumDevisLigne As String = ""
                 Dim iQte As Integer = 0
                 Dim lgSigne As Integer = -1
 
@@ -248,9 +248,9 @@ Partial Public Class Reflex_Client
                     ' pair is stored before the test, so following lines with the same pair are
                     ' not skipped. A read that throws, such as on a null Quantite or Total_HT,
                     ' also skips the line.
-                    If FactMemo.Numero_Dossier <> sNumCommande Or FactMemo.Numero_Devis <> sNumDossier Then
+                    If FactMemo.Numero_Dossier <> sNumCommande Or FactMemo.Numero_Devis <> sNumDevisLigne Then
                         sNumCommande = FactMemo.Numero_Dossier
-                        sNumDossier = FactMemo.Numero_Devis
+                        sNumDevisLigne = FactMemo.Numero_Devis
                         Try
                             If (FactMemo.Quantite = 0 And FactMemo.Total_HT = 0) Then
                                 Continue For
