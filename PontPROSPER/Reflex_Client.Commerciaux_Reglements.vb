@@ -312,7 +312,6 @@ Partial Public Class Reflex_Client
         Dim ds_ref As New dscrmk_echeance
         Dim Ordre As Integer
         Dim dr_ref As dscrmk_echeance.crmk_echeanceRow
-        Dim oldname As String
         Dim libellesAjoutes As New System.Collections.Generic.List(Of String)
         Dim dr_perso As dsModeReglements.CODEREGLRow
 
@@ -336,7 +335,6 @@ Partial Public Class Reflex_Client
 
             ds_ref.crmk_echeance.Rows.Add(dr_ref)
 
-            oldname = ""
             Ordre = 1
 
             ' Ordre advances for every source row, including rows whose label is dropped as a
@@ -375,7 +373,6 @@ Partial Public Class Reflex_Client
                 ' discarded.
                 If Not libellesAjoutes.Contains(dr_ref.lib_echeance) Then
                     libellesAjoutes.Add(dr_ref.lib_echeance)
-                    oldname = dr_ref.lib_echeance
                     ds_ref.crmk_echeance.Rows.Add(dr_ref)
                 End If
 
