@@ -312,7 +312,7 @@ Partial Public Class Reflex_Client
         Dim ds_ref As New dscrmk_echeance
         Dim Ordre As Integer
         Dim dr_ref As dscrmk_echeance.crmk_echeanceRow
-        Dim libellesAjoutes As New System.Collections.Generic.List(Of String)
+        Dim libellesAjoutes As New List(Of String)
         Dim dr_perso As dsModeReglements.CODEREGLRow
 
         RaiseEvent Affiche_Traitement(Me, New Reflex_Event("Transfert des échéances..."))
