@@ -842,9 +842,12 @@ Public Class Memo_Bloc
                     Return 0
                 End If
 
+                ' Each occurrence is handed over as a shallow MemberwiseClone, so the next Reset and
+                ' Lecture on temp2 do not overwrite the fields it holds.
+                Dim occurrence As Memo_Bloc = CType(temp2.MemberwiseClone, Memo_Bloc)
                 'on passe la valeur de l'index de traitement en plus de l'objet
                 Dim paramIndexedLect As Object
-                paramIndexedLect = New Object() {jDx.ToString, CType(temp2.MemberwiseClone, Memo_Bloc)}
+                paramIndexedLect = New Object() {jDx.ToString, occurrence}
 
                 'la première fois on crée le délégué
                 If C Is Nothing Then
@@ -857,11 +860,9 @@ Public Class Memo_Bloc
 
                         ' Copie l'objet, attention une instance de delegue ne peut etre copié.
                         C = CType([Delegate].CreateDelegate(GetType(MethodSM), Me, method), MethodSM)
-                        ' Each occurrence is handed over as a shallow MemberwiseClone, so the next
-                        ' Reset and Lecture on temp2 do not overwrite the fields it holds.
-                        ' Collections held in fields stay shared with temp2. The first argument is
-                        ' the 0-based occurrence number as text, such as "0" or "1".
-                        C.Invoke(jDx.ToString, CType(temp2.MemberwiseClone, Memo_Bloc))
+                        ' Collections held in the occurrence's fields stay shared with temp2. The
+                        ' first argument is the 0-based occurrence number as text, such as "0" or "1".
+                        C.Invoke(jDx.ToString, occurrence)
 
                     Catch ex As Exception
                         ' When the handler cannot be bound as MethodSM, C stays Nothing. Every
@@ -869,7 +870,7 @@ Public Class Memo_Bloc
                         m_Type.InvokeMember(p_Struct_Element.Propritete_Associee, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.InvokeMethod Or BindingFlags.GetProperty, Nothing, Me, paramIndexedLect)
                     End Try
                 Else
-                    C.Invoke(jDx.ToString, CType(temp2.MemberwiseClone, Memo_Bloc))
+                    C.Invoke(jDx.ToString, occurrence)
                 End If
 
                 iDx += temp2.Nombre_Lignes_Lues
