@@ -47,14 +47,14 @@ Module Divers
 	End Function
 
 	Public Function OuvrirConnexion(ByVal strDataSource As String, ByVal lngTypeSource As Integer, _
-	 Optional ByVal strParametre As String = "", Optional ByVal blnSilencieux As Boolean = False) As SqlConnection
+	 Optional ByVal strParametre As String = "", Optional ByVal blnSilencieux As Boolean = False) As ADODB.Connection
 
 		Dim RetMsg As String
 		Dim delim1 As Integer
 		Dim delim2 As Integer
 		Dim cnOld As Cursor
 		Dim RefSource As String
-		Dim conn As SqlConnection
+		Dim conn As ADODB.Connection
 		Dim strInstance As String
 
 		'strparametre= prospeNet , SQlserver_Instance
@@ -68,7 +68,7 @@ Module Divers
 			cnOld = Cursor.Current
 			Cursor.Current = Cursors.WaitCursor
 
-			conn = New SqlConnection
+			conn = New ADODB.Connection
 
 ChoixSource:
 			Select Case lngTypeSource
@@ -94,7 +94,7 @@ ChoixSource:
 					If Right(LCase(strDataSource), 4) = ".mdb" Then RefSource = TableSpace(strDataSource) Else _
 					 delim1 = InStr(strDataSource, "/") : If delim1 = 0 Then RefSource = strDataSource Else RefSource = Mid(strDataSource, delim1 + 1)
 
-					conn.ConnectionString = "Persist Security Info=False;Trusted_Connection=true;User ID=PROSPER;pwd=<password>;Initial Catalog=" & RefSource & _
+					conn.ConnectionString = "Provider=SQLOLEDB;Persist Security Info=False;Trusted_Connection=true;User ID=PROSPER;pwd=<password>;Initial Catalog=" & RefSource & _
 					  ";server=" & strInstance
 
 					conn.Open()
