@@ -313,8 +313,7 @@ Public Class Memo_Devis_Solution_Int
   <Attribut_Condition_Validateur("Numero", "0")> _
   Private m_Prix_Papier As Double                'DS58
     ''' <summary>
-    ''' Stored as a Double so that SetPrixMille keeps decimals. Only the Prix_Du_Mille property
-    ''' narrows it to an Integer.
+    ''' Stored as a Double so that SetPrixMille keeps decimals.
     ''' </summary>
     <Attribut_Propriete_Associee("SetPrixMille")> _
     <Attribut_Index(1, 59)> _
@@ -915,14 +914,11 @@ Public Class Memo_Devis_Solution_Int
         End Set
     End Property
     ''' <summary>Prix du mille</summary>
-    Public Property Prix_Du_Mille() As Integer
+    Public Property Prix_Du_Mille() As Double
         Get
-            ' CInt rounds half to even. A stored 12.5 reads as 12, 13.5 as 14, and 12.6 as 13.
-            Return CInt(m_Prix_Mille)
+            Return m_Prix_Mille
         End Get
-        Set(ByVal value As Integer)
-            ' The Integer is widened to a Double. Writing back a value read from the getter drops
-            ' the decimals SetPrixMille had kept, so 12.6 becomes 13.
+        Set(ByVal value As Double)
             m_Prix_Mille = value
         End Set
     End Property
@@ -1298,7 +1294,7 @@ Public Class Memo_Devis_Solution_Int
         Double.TryParse(value, m_Prix_Papier)
     End Sub
     Public Sub SetPrixMille(ByVal value As String)
-        ' Decimals are kept here; they are lost only when read or written through Prix_Du_Mille.
+        ' Decimals are kept here.
         Double.TryParse(value, m_Prix_Mille)
     End Sub
     Public Sub SetLigneTarifPapier(ByVal value As String)
