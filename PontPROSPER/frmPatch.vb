@@ -1672,21 +1672,21 @@ FinLecture:
 
                 chkTout.Checked = True
             End If
-            If (_iValeur And 2) = 2 Then
+            If _iValeur <> -1 And (_iValeur And 2) = 2 Then
                 chkTout.Checked = False
                 chkDevis.Checked = True
             Else
                 chkDevis.Checked = False
             End If
 
-            If (_iValeur And 4) = 4 Then
+            If _iValeur <> -1 And (_iValeur And 4) = 4 Then
                 chkTout.Checked = False
                 chkCommande.Checked = True
             Else
                 chkCommande.Checked = False
             End If
 
-            If (_iValeur And 8) = 8 Then
+            If _iValeur <> -1 And (_iValeur And 8) = 8 Then
                 chkTout.Checked = False
                 chkFacture.Checked = True
             Else

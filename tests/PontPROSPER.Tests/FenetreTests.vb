@@ -110,6 +110,16 @@ Public Class FenetreTests
         Assert.True(f.chkDevis.Checked)
         Assert.True(f.chkCommande.Checked)
         Assert.False(f.chkFacture.Checked)
+        ' « tout » sauvegardé (-1) se relit « tout » à l'ouverture suivante
+        f.ongGeneral.SelectedTab = f.tabConfig
+        f.chkTout.Checked = True
+        f.cmdSauvegarde.PerformClick()
+        Assert.Equal("OPTIONS=-1", Banc.Lire(m_Prosper, "SELECT CLE, VALEUR FROM PARAMDIVERS WHERE CLE = 'OPTIONS'"))
+        f.Close()
+        m_Fenetre = New frmPatch
+        m_Fenetre.Show()
+        Assert.True(m_Fenetre.chkTout.Checked)
+        Assert.False(m_Fenetre.chkDevis.Checked)
     End Sub
 
     <Fact()> _
