@@ -783,11 +783,11 @@ FinLecture:
 
 
             End If
+            blnExiste = True
 
         Catch ex As Exception
             blnExiste = False
         End Try
-        blnExiste = True
         Return blnExiste
 
     End Function
