@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 
 Module Divers
@@ -24,7 +23,7 @@ Module Divers
 	Public Sub OuvrirDbProsper()
 		' The database is prosper.mdb under Rbase\Rfich, and DbProvider decides whether it opens
 		' through Jet or SQL Server. If no connection comes back, End stops the whole application.
-		dbProsper = CType(CObj(OuvrirConnexion(Rbase & "\" & Rfich & "\prosper.mdb", DbProvider())), ADODB.Connection)
+		dbProsper = OuvrirConnexion(Rbase & "\" & Rfich & "\prosper.mdb", DbProvider())
 		If dbProsper Is Nothing Then End
 	End Sub
 
